@@ -8,7 +8,7 @@ Partial Public Class FRM_Hauptmenü
     ''' Every query in this form runs over this one connection; each method opens it and closes it
     ''' again before returning, so no two of these methods may run at the same time.
     ''' </summary>
-    Dim con As New MySqlConnection("server=mysql.hosting.example;user id=DB_USER;password=DB_PASSWORD;database=db_name")
+    Dim con As New MySqlConnection("server=mysql.hosting.example;user id=DB_USER;password=DB_PASSWORD;database=db_konstruktion")
 
     ''' <summary>
     ''' SQL is still Nothing when this field is set up; the code below always builds a new
@@ -76,7 +76,7 @@ Partial Public Class FRM_Hauptmenü
         'BLECHE
         Try
             con.Open()
-            SQL = "SELECT * FROM db_name.tbl_bleche"
+            SQL = "SELECT * FROM db_konstruktion.tbl_bleche"
             myCmd = New MySqlCommand(SQL, con)
             LESEN = myCmd.ExecuteReader()
             ' Every row is added as read, so a Blechart value stored twice shows up twice in the
@@ -99,7 +99,7 @@ Partial Public Class FRM_Hauptmenü
         Try
 
             con.Open()
-            SQL = "SELECT * FROM db_name.tbl_00 WHERE App = @App"
+            SQL = "SELECT * FROM db_konstruktion.tbl_00 WHERE App = @App"
             myCmd = New MySqlCommand(SQL, con)
             ' Only users whose App column equals the text in TXT_App are listed.
             myCmd.Parameters.AddWithValue("@App", TXT_App.Text)
@@ -571,7 +571,7 @@ Partial Public Class FRM_Hauptmenü
             con.Open()
             ' This runs on every keystroke and matches only the whole name; partial text finds no
             ' row and leaves the fields as they were.
-            SQL = "SELECT * FROM db_name.tbl_werkstoffe WHERE Werkstoff = @Werkstoff"
+            SQL = "SELECT * FROM db_konstruktion.tbl_werkstoffe WHERE Werkstoff = @Werkstoff"
             myCmd = New MySqlCommand(SQL, con)
             myCmd.Parameters.AddWithValue("@Werkstoff", TXT_Suche_Werkstoff.Text)
             LESEN = myCmd.ExecuteReader()
@@ -634,7 +634,7 @@ Partial Public Class FRM_Hauptmenü
             con.Open()
 
             ' Same lookup as the name search, matched exactly on the material number.
-            SQL = "SELECT * FROM db_name.tbl_werkstoffe WHERE Werkstoff_Nr = @WerkstoffNr"
+            SQL = "SELECT * FROM db_konstruktion.tbl_werkstoffe WHERE Werkstoff_Nr = @WerkstoffNr"
 
             myCmd = New MySqlCommand(SQL, con)
             myCmd.Parameters.AddWithValue("@WerkstoffNr", TXT_Suche_Werk_Nr.Text)

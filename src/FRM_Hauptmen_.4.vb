@@ -19,7 +19,7 @@ Partial Public Class FRM_Hauptmenü
 
             Try
                 con.Open()
-                SQL = "UPDATE db303800x3048251.tbl_normen SET
+                SQL = "UPDATE db_konstruktion.tbl_normen SET
                     Norm_KZ=@Norm_KZ,
                     Norm=@Norm,
                     Thema=@Thema,
@@ -73,7 +73,7 @@ Partial Public Class FRM_Hauptmenü
 
             Try
                 con.Open()
-                SQL = "UPDATE db303800x3048251.tbl_normen SET
+                SQL = "UPDATE db_konstruktion.tbl_normen SET
                     Norm_KZ=@Norm_KZ,
                     Norm=@Norm,
                     Thema=@Thema,
@@ -218,7 +218,7 @@ Partial Public Class FRM_Hauptmenü
 
         Try
             con.Open()
-            SQL = "INSERT INTO db303800x3048251.tbl_normen SET
+            SQL = "INSERT INTO db_konstruktion.tbl_normen SET
                     Norm_KZ=@Norm_KZ,
                     Norm=@Norm,
                     Thema=@Thema,
@@ -397,7 +397,7 @@ Partial Public Class FRM_Hauptmenü
         'Lesen
         Try
             con.Open()
-            SQL = "SELECT * FROM db303800x3048251.tbl_00 WHERE User = @User"
+            SQL = "SELECT * FROM db_konstruktion.tbl_00 WHERE User = @User"
 
             'SELECT Befehl mit Argumenten ausführen
             myCmd = New MySqlCommand(SQL, con)
@@ -627,7 +627,7 @@ Partial Public Class FRM_Hauptmenü
 
         Try
             con.Open()
-            SQL = "UPDATE db303800x3048251.tbl_00 SET
+            SQL = "UPDATE db_konstruktion.tbl_00 SET
                     User=@User,
                     PW=@PW,
                     Firma=@Firma,
@@ -734,7 +734,7 @@ Partial Public Class FRM_Hauptmenü
 
             Try
                 con.Open()
-                SQL = "INSERT INTO db303800x3048251.tbl_00 SET
+                SQL = "INSERT INTO db_konstruktion.tbl_00 SET
                     User=@User,
                     PW=@PW,
                     Firma=@Firma,
@@ -777,7 +777,7 @@ Partial Public Class FRM_Hauptmenü
 
             Try
                 con.Open()
-                SQL = "SELECT * FROM db303800x3048251.tbl_00 WHERE App = @App"
+                SQL = "SELECT * FROM db_konstruktion.tbl_00 WHERE App = @App"
 
                 'SELECT Befehl mit Argumenten ausführen
                 myCmd = New MySqlCommand(SQL, con)

@@ -13,7 +13,7 @@ Partial Public Class FRM_Hauptmenü
         Try
             con.Open()
 
-            SQL = "DELETE FROM db303800x3048251.tbl_00 WHERE ID_Login = @ID_Login"
+            SQL = "DELETE FROM db_konstruktion.tbl_00 WHERE ID_Login = @ID_Login"
             myCmd = New MySqlCommand(SQL, con)
             ' The ID goes in as a parameter, so the typed text is never spliced into the SQL
             ' string.
@@ -54,7 +54,7 @@ Partial Public Class FRM_Hauptmenü
             con.Open()
             ' Only accounts whose App column equals TXT_App.Text are listed again. TXT_App is
             ' hidden above, but its text still serves as the filter.
-            SQL = "SELECT * FROM db303800x3048251.tbl_00 WHERE App = @App"
+            SQL = "SELECT * FROM db_konstruktion.tbl_00 WHERE App = @App"
 
             myCmd = New MySqlCommand(SQL, con)
             myCmd.Parameters.AddWithValue("@App", TXT_App.Text)
@@ -88,7 +88,7 @@ Partial Public Class FRM_Hauptmenü
         Try
             con.Open()
             ' This is an exact match on the whole word, so a partly typed word finds nothing.
-            SQL = "SELECT * FROM db303800x3048251.tbl_vokabeln WHERE Englisch = @Englisch"
+            SQL = "SELECT * FROM db_konstruktion.tbl_vokabeln WHERE Englisch = @Englisch"
             myCmd = New MySqlCommand(SQL, con)
             myCmd.Parameters.AddWithValue("@Englisch", TXT_Suche_Englisch.Text)
             LESEN = myCmd.ExecuteReader
@@ -112,7 +112,7 @@ Partial Public Class FRM_Hauptmenü
 
         Try
             con.Open()
-            SQL = "SELECT * FROM db303800x3048251.tbl_vokabeln WHERE Deutsch = @Deutsch"
+            SQL = "SELECT * FROM db_konstruktion.tbl_vokabeln WHERE Deutsch = @Deutsch"
             myCmd = New MySqlCommand(SQL, con)
             myCmd.Parameters.AddWithValue("@Deutsch", TXT_Suche_Deutsch.Text)
             LESEN = myCmd.ExecuteReader
@@ -154,7 +154,7 @@ Partial Public Class FRM_Hauptmenü
     Private Sub Verben_TextChanged(sender As Object, e As EventArgs) Handles TXT_Verben.TextChanged
         Try
             con.Open()
-            SQL = "SELECT * FROM db303800x3048251.tbl_irregular_verbs WHERE Verb1 = @Verb1"
+            SQL = "SELECT * FROM db_konstruktion.tbl_irregular_verbs WHERE Verb1 = @Verb1"
             myCmd = New MySqlCommand(SQL, con)
             myCmd.Parameters.AddWithValue("@Verb1", TXT_Verben.Text)
             LESEN = myCmd.ExecuteReader

@@ -1,0 +1,6 @@
+''' <summary>
+''' Code side of the partial form; the controls and layout live in InitializeComponent.
+''' </summary>
+Public Class FRM_Scheiben
+
+End Class
