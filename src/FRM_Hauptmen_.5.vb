@@ -75,7 +75,7 @@ Partial Public Class FRM_Hauptmenü
         MessageBox.Show("Anwender wurde gelöscht!")
 
     End Sub
-    Private Sub Form1_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
+    Private Sub Form1_Closing(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles Me.FormClosed
         ' Closing this window ends the whole application, so any other open form, such as the
         ' vocabulary form, closes with it.
         Application.Exit()

@@ -262,6 +262,7 @@ Partial Class FRM_Schrauben
         '
         'DGV
         '
+        Me.DGV.AllowUserToAddRows = False
         Me.DGV.AllowUserToDeleteRows = False
         Me.DGV.AllowUserToResizeColumns = False
         Me.DGV.AllowUserToResizeRows = False
