@@ -297,7 +297,7 @@ Partial Public Class FRM_Hauptmenü
             TXT_Status.Text = ""
             TXT_Ersatz.Text = ""
             TXT_Ersetzt.Text = ""
-            WB1.Url = Nothing
+            WB1.Navigate("about:blank")
 
         Else
             TXT_Suche_Norm.ReadOnly = False
@@ -328,7 +328,7 @@ Partial Public Class FRM_Hauptmenü
             TXT_Status.Text = ""
             TXT_Ersatz.Text = ""
             TXT_Ersetzt.Text = ""
-            WB1.Url = Nothing
+            WB1.Navigate("about:blank")
 
         Else
             TXT_Suche_Norm.ReadOnly = True
@@ -359,7 +359,7 @@ Partial Public Class FRM_Hauptmenü
             TXT_Status.Text = ""
             TXT_Ersatz.Text = ""
             TXT_Ersetzt.Text = ""
-            WB1.Url = Nothing
+            WB1.Navigate("about:blank")
 
         Else
             TXT_Suche_Norm.ReadOnly = True
@@ -476,7 +476,7 @@ Partial Public Class FRM_Hauptmenü
                 ' full view stays off instead of attempting a download.
                 If TXT_PDF_Pfad.Text = "" Then
                     BTM_Vollansicht.Enabled = False
-                    WB1.Url = Nothing
+                    WB1.Navigate("about:blank")
                 Else
                     PDF()
                 End If
@@ -571,7 +571,7 @@ Partial Public Class FRM_Hauptmenü
 
                 If TXT_PDF_Pfad.Text = "" Then
                     BTM_Vollansicht.Enabled = False
-                    WB1.Url = Nothing
+                    WB1.Navigate("about:blank")
                 Else
                     PDF()
                 End If
@@ -668,7 +668,7 @@ Partial Public Class FRM_Hauptmenü
 
                 If TXT_PDF_Pfad.Text = "" Then
                     BTM_Vollansicht.Enabled = False
-                    WB1.Url = Nothing
+                    WB1.Navigate("about:blank")
                 Else
                     PDF()
                 End If
@@ -790,7 +790,7 @@ Partial Public Class FRM_Hauptmenü
     ''' on selection.
     ''' </summary>
     Private Sub CBO_Ausgabe_MouseClick(sender As Object, e As EventArgs) Handles CBO_Ausgabe.MouseClick
-        WB1.Url = Nothing
+        WB1.Navigate("about:blank")
     End Sub
 
     ''' <summary>
@@ -810,7 +810,7 @@ Partial Public Class FRM_Hauptmenü
             TXT_Status.Text = ""
             TXT_Ersatz.Text = ""
             TXT_Ersetzt.Text = ""
-            WB1.Url = Nothing
+            WB1.Navigate("about:blank")
             e.Handled = True
             BTM_Normen_Change.Enabled = False
         End If

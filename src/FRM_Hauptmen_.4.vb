@@ -123,7 +123,7 @@ Partial Public Class FRM_Hauptmenü
         TXT_PDF_Pfad.Text = ""
         TXT_NormDateiName.Text = ""
         TXT_ID_Normen.Text = ""
-        WB1.Url = Nothing
+        WB1.Navigate("about:blank")
 
         TXT_Thema.ReadOnly = True
         TXT_Ausgabe.ReadOnly = True
@@ -173,7 +173,7 @@ Partial Public Class FRM_Hauptmenü
         TXT_NormDateiName.Visible = True
         BTM_PDF_Anhang.Visible = True
 
-        WB1.Url = Nothing
+        WB1.Navigate("about:blank")
 
         BTM_Normen_Save2.Visible = True
         BTM_Normen_Cancel2.Visible = True
@@ -259,8 +259,14 @@ Partial Public Class FRM_Hauptmenü
             TXT_Ersetzt.ReadOnly = True
 
             BTM_Neue_Norm.Enabled = True
+            BTM_Normen_Change.Visible = True
+            TXT_NormDateiName.Visible = False
+            BTM_PDF_Anhang.Enabled = True
+            BTM_PDF_Anhang.Visible = False
 
+            BTM_Normen_Save2.Enabled = True
             BTM_Normen_Save2.Visible = False
+            BTM_Normen_Cancel2.Enabled = True
             BTM_Normen_Cancel2.Visible = False
 
         Else
@@ -319,7 +325,7 @@ Partial Public Class FRM_Hauptmenü
         TXT_PDF_Pfad.Text = ""
         TXT_NormDateiName.Text = ""
         TXT_ID_Normen.Text = ""
-        WB1.Url = Nothing
+        WB1.Navigate("about:blank")
 
         TXT_Thema.ReadOnly = True
         TXT_Ausgabe.ReadOnly = True
@@ -374,7 +380,7 @@ Partial Public Class FRM_Hauptmenü
         BTM_Neue_Norm.Enabled = True
         TXT_NormDateiName.Visible = False
 
-        WB1.Url = Nothing
+        WB1.Navigate("about:blank")
 
         BTM_PDF_Anhang.Visible = False
 
