@@ -35,7 +35,7 @@ Public Class WerkstoffeTests
     End Sub
 
     <Fact>
-    Public Sub NeuenWerkstoffAnlegenUndÄndern()
+    Public Sub NeuenWerkstoffAnlegenOderAbbrechen()
         Run(Sub()
                 Dim f = Werkstoffe()
                 Dim name = Neu("Werkstoff")
@@ -49,33 +49,45 @@ Public Class WerkstoffeTests
                 Ctl(f, "TXT_Rm").Text = "510"
                 Assert.Equal({"Daten wurden angelegt!"}, Meldungen(Sub() Ctl(f, "BTM_Save").PerformClick()))
                 Assert.Equal(">=  355", Wert("SELECT Re FROM tbl_werkstoffe WHERE Werkstoff = @p0", name))
+                Assert.Equal("≈  510", Wert("SELECT Rm FROM tbl_werkstoffe WHERE Werkstoff = @p0", name))
                 Assert.Equal("7.9", Wert("SELECT Dichte FROM tbl_werkstoffe WHERE Werkstoff = @p0", name))
                 Assert.Equal("-", Wert("SELECT Werkstoff_Nr FROM tbl_werkstoffe WHERE Werkstoff = @p0", name))
+                Assert.True(Ctl(f, "TXT_Werkstoff").ReadOnly)
 
-                Ctl(f, "TXT_Suche_Werkstoff").Text = name
-                Assert.Equal("≈  510", Ctl(f, "TXT_Rm").Text)
-                Ctl(f, "BTM_Change").PerformClick()
-                Ctl(f, "TXT_Passwort").Text = "15963"
-                Taste(Ctl(f, "TXT_Passwort"), Keys.Enter)
-                Assert.True(Ctl(f, "BTM_SaveChange").Visible)
-                Ctl(f, "TXT_Verwendung").Text = "Wellen"
-                Assert.Equal({"Daten wurden geändert!"}, Meldungen(Sub() Ctl(f, "BTM_SaveChange").PerformClick()))
-                Assert.Equal("Wellen", Wert("SELECT Verwendung FROM tbl_werkstoffe WHERE Werkstoff = @p0", name))
-                Assert.False(Ctl(f, "BTM_SaveChange").Visible)
-            End Sub)
-    End Sub
-
-    <Fact>
-    Public Sub AbbrechenUndFalscherCodeSperrenDieEingabe()
-        Run(Sub()
-                Dim f = Werkstoffe()
                 Ctl(f, "BTM_Neu").PerformClick()
                 Assert.False(Ctl(f, "TXT_Werkstoff").ReadOnly)
                 Ctl(f, "BTM_Cancel").PerformClick()
                 Assert.True(Ctl(f, "TXT_Werkstoff").ReadOnly)
                 Assert.True(Ctl(f, "BTM_Neu").Enabled)
                 Assert.False(Ctl(f, "BTM_Save").Visible)
+            End Sub)
+    End Sub
 
+    <Fact>
+    Public Sub WerkstoffMitCodeÄndern()
+        Run(Sub()
+                Dim f = Werkstoffe()
+                Dim name = Neu("Werkstoff")
+                Wert("INSERT INTO tbl_werkstoffe SET Typ = 'M', Werkstoff = @p0, Gruppe = 'Federstahl'", name)
+                Taste(Ctl(f, "TXT_Suche_Werkstoff"), Keys.Back)
+                Ctl(f, "TXT_Suche_Werkstoff").Text = name
+                Assert.Equal("Federstahl", Ctl(f, "TXT_Gruppe").Text)
+                Ctl(f, "BTM_Change").PerformClick()
+                Ctl(f, "TXT_Passwort").Text = "15963"
+                Taste(Ctl(f, "TXT_Passwort"), Keys.Enter)
+                Assert.False(Ctl(f, "TXT_Verwendung").ReadOnly)
+                Ctl(f, "TXT_Verwendung").Text = "Blattfedern"
+                Assert.Equal({"Daten wurden geändert!"}, Meldungen(Sub() Ctl(f, "BTM_SaveChange").PerformClick()))
+                Assert.Equal("Blattfedern", Wert("SELECT Verwendung FROM tbl_werkstoffe WHERE Werkstoff = @p0", name))
+                Assert.False(Ctl(f, "BTM_SaveChange").Visible)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub FalscherCodeSperrtDieÄnderung()
+        Run(Sub()
+                Dim f = Werkstoffe()
+                Taste(Ctl(f, "TXT_Suche_Werkstoff"), Keys.Back)
                 Ctl(f, "TXT_Suche_Werkstoff").Text = "C45"
                 Ctl(f, "BTM_Change").PerformClick()
                 Ctl(f, "TXT_Passwort").Text = "15964"
