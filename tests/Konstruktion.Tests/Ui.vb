@@ -13,6 +13,10 @@ Public Module Ui
     Private ReadOnly Aufträge As New BlockingCollection(Of Action)
     Private ReadOnly UiThread As Thread = Starten()
 
+    ''' <summary>Texts of the message boxes shown since the last look; a timer closes each box.</summary>
+    Private ReadOnly Texte As New List(Of String)
+    Private Wächter As Windows.Forms.Timer
+
     Private Function Starten() As Thread
         Dim t As New Thread(Sub()
                                 For Each auftrag In Aufträge.GetConsumingEnumerable()
@@ -25,13 +29,30 @@ Public Module Ui
         Return t
     End Function
 
-    ''' <summary>Runs a test's body on the UI thread and rethrows what it threw there.</summary>
+    Private Sub BoxenSchließen()
+        For Each box In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.GetType().Name = "MessageBoxForm").ToList()
+            Texte.Add(box.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(box))
+            box.Close()
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Runs a test's body on the UI thread and rethrows what it threw there. A message box that the
+    ''' test did not wait for fails it.
+    ''' </summary>
     Public Sub Run(body As Action)
         Dim fehler As ExceptionDispatchInfo = Nothing
         Using fertig As New ManualResetEventSlim
             Aufträge.Add(Sub()
                              Try
+                                 If Wächter Is Nothing Then
+                                     Wächter = New Windows.Forms.Timer With {.Interval = 50}
+                                     AddHandler Wächter.Tick, AddressOf BoxenSchließen
+                                     Wächter.Start()
+                                 End If
+                                 Texte.Clear()
                                  body()
+                                 Assert.Empty(Texte)
                              Catch ex As Exception
                                  fehler = ExceptionDispatchInfo.Capture(ex)
                              End Try
@@ -85,23 +106,16 @@ Public Module Ui
     End Sub
 
     ''' <summary>
-    ''' Runs the action and returns the texts of the message boxes it showed, closing each one from
-    ''' a timer, since a box is modal. Waits up to the given time for the expected count of boxes.
+    ''' Runs the action and returns the texts of the message boxes it showed, waiting up to the given
+    ''' time for the expected count of boxes.
     ''' </summary>
     Public Function Meldungen(action As Action, Optional anzahl As Integer = 1, Optional ms As Integer = 5000) As List(Of String)
-        Dim texte As New List(Of String)
-        Dim timer As New Windows.Forms.Timer With {.Interval = 50}
-        AddHandler timer.Tick, Sub()
-                                   For Each box In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.GetType().Name = "MessageBoxForm").ToList()
-                                       texte.Add(box.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(box))
-                                       box.Close()
-                                   Next
-                               End Sub
-        timer.Start()
+        Texte.Clear()
         action()
-        Warten(Function() texte.Count >= anzahl, ms)
-        timer.Stop()
-        Return texte
+        Warten(Function() Texte.Count >= anzahl, ms)
+        Dim gezeigt = Texte.ToList()
+        Texte.Clear()
+        Return gezeigt
     End Function
 
     ''' <summary>Handles the window messages until the condition holds or the time is up.</summary>
