@@ -1,11 +1,5 @@
 Public Class EnglischAdminTests
 
-    Private Function Reiter(tab As String) As Form
-        Dim menü = Hauptmenü()
-        Ctl(menü, "TabControl1").SelectedTab = Ctl(menü, tab)
-        Return menü
-    End Function
-
     <Fact>
     Public Sub ÜbersetzenUndUnregelmäßigeVerben()
         Run(Sub()

@@ -4,12 +4,6 @@ Public Class NormenTests
     Private Const Ablage = "/srv/konstruktion-ftp/normen/"
     Private Const Download = "C:\Users\Public\Downloads\Norm.pdf"
 
-    Private Function Normen() As Form
-        Dim menü = Hauptmenü()
-        Ctl(menü, "TabControl1").SelectedTab = Ctl(menü, "TP_Normen")
-        Return menü
-    End Function
-
     ''' <summary>A PDF on this machine, as the user picks it for upload.</summary>
     Private Function PdfDatei() As String
         Dim pfad = Path.Combine(Path.GetTempPath(), Neu("Norm") & ".pdf")
@@ -20,7 +14,7 @@ Public Class NormenTests
     <Fact>
     Public Sub NormSuchenPdfLadenAusgabeWählenUndVollansicht()
         Run(Sub()
-                Dim f = Normen()
+                Dim f = Reiter("TP_Normen")
                 Ctl(f, "RB_DIN").Checked = True
                 File.Delete(Download)
                 Ctl(f, "TXT_Suche_Norm").Text = "6935"
@@ -54,7 +48,7 @@ Public Class NormenTests
     <Fact>
     Public Sub NormÄndernOhneUndMitNeuemPdf()
         Run(Sub()
-                Dim f = Normen()
+                Dim f = Reiter("TP_Normen")
                 Dim norm = Neu("9")
                 Wert("INSERT INTO tbl_normen SET Norm_KZ = 'DIN', Norm = @p0, Thema = 'Prüfnorm', Ausgabe = '2020-01', Pfad = 'ftp://files.example/normen/KeineVorschau.pdf'", norm)
                 Ctl(f, "RB_DIN").Checked = True
@@ -79,7 +73,7 @@ Public Class NormenTests
     <Fact>
     Public Sub NeueNormOhneUndMitPdf()
         Run(Sub()
-                Dim f = Normen()
+                Dim f = Reiter("TP_Normen")
                 For Each mitPdf In {False, True}
                     Dim norm = Neu("8")
                     Ctl(f, "BTM_Neue_Norm").PerformClick()

@@ -16,8 +16,7 @@ Public Class ProgrammendeTests
     <Fact>
     Public Sub SchließenDesHauptmenüsBeendetDasProgramm()
         Run(Sub()
-                Dim f = Hauptmenü()
-                Ctl(f, "TabControl1").SelectedTab = Ctl(f, "TP_Englisch")
+                Dim f = Reiter("TP_Englisch")
                 Ctl(f, "BTM_Vokabel_Neu").PerformClick()
                 f.Close()
                 Assert.Empty(Application.OpenForms)

@@ -90,11 +90,16 @@ Public Module Ui
         Return Offen("FRM_Hauptmenü")
     End Function
 
-    ''' <summary>Shows the main menu's tab and clicks the button that opens a window there.</summary>
-    Public Function Öffnen(tab As String, button As String, form As String) As Form
+    ''' <summary>The main menu with that tab shown.</summary>
+    Public Function Reiter(tab As String) As Form
         Dim menü = Hauptmenü()
         Ctl(menü, "TabControl1").SelectedTab = Ctl(menü, tab)
-        Ctl(menü, button).PerformClick()
+        Return menü
+    End Function
+
+    ''' <summary>Shows the main menu's tab and clicks the button that opens a window there.</summary>
+    Public Function Öffnen(tab As String, button As String, form As String) As Form
+        Ctl(Reiter(tab), button).PerformClick()
         Return Offen(form)
     End Function
 

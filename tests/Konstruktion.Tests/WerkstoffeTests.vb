@@ -1,15 +1,9 @@
 Public Class WerkstoffeTests
 
-    Private Function Werkstoffe() As Form
-        Dim menü = Hauptmenü()
-        Ctl(menü, "TabControl1").SelectedTab = Ctl(menü, "TP_Werkstoffe")
-        Return menü
-    End Function
-
     <Fact>
     Public Sub NachNummerOderNameSuchenNachTypFilternUndMitRücktasteLeeren()
         Run(Sub()
-                Dim f = Werkstoffe()
+                Dim f = Reiter("TP_Werkstoffe")
                 ' Each search box clears the other, so a user empties the form with Backspace first.
                 Taste(Ctl(f, "TXT_Suche_Werk_Nr"), Keys.Back)
                 Ctl(f, "TXT_Suche_Werk_Nr").Text = "1.0038"
@@ -37,7 +31,7 @@ Public Class WerkstoffeTests
     <Fact>
     Public Sub NeuenWerkstoffAnlegenOderAbbrechen()
         Run(Sub()
-                Dim f = Werkstoffe()
+                Dim f = Reiter("TP_Werkstoffe")
                 Dim name = Neu("Werkstoff")
                 Ctl(f, "BTM_Neu").PerformClick()
                 Ctl(f, "CBO_Typ").Text = "M"
@@ -66,7 +60,7 @@ Public Class WerkstoffeTests
     <Fact>
     Public Sub WerkstoffMitCodeÄndern()
         Run(Sub()
-                Dim f = Werkstoffe()
+                Dim f = Reiter("TP_Werkstoffe")
                 Dim name = Neu("Werkstoff")
                 Wert("INSERT INTO tbl_werkstoffe SET Typ = 'M', Werkstoff = @p0, Gruppe = 'Federstahl'", name)
                 Taste(Ctl(f, "TXT_Suche_Werkstoff"), Keys.Back)
@@ -86,7 +80,7 @@ Public Class WerkstoffeTests
     <Fact>
     Public Sub FalscherCodeSperrtDieÄnderung()
         Run(Sub()
-                Dim f = Werkstoffe()
+                Dim f = Reiter("TP_Werkstoffe")
                 Taste(Ctl(f, "TXT_Suche_Werkstoff"), Keys.Back)
                 Ctl(f, "TXT_Suche_Werkstoff").Text = "C45"
                 Ctl(f, "BTM_Change").PerformClick()
@@ -100,7 +94,7 @@ Public Class WerkstoffeTests
     <Fact>
     Public Sub InfoKnöpfeZeigenDieGruppe()
         Run(Sub()
-                Dim f = Werkstoffe()
+                Dim f = Reiter("TP_Werkstoffe")
                 For Each paar In {({"BTM_Info1", "Vergütungsstahl", "FRM_Vergütungsstahl"}), ({"BTM_Info1", "Automatenstahl", "FRM_Automatenstahl"}),
                                   ({"BTM_Info1", "Einsatzstahl", "FRM_Einsatzstahl"}), ({"BTM_Info1", "Nichteisenmetalle", "FRM_Nichteisenmetalle"}),
                                   ({"BTM_Info1", "Nitrierstahl", "FRM_Nitrierstahl"}), ({"BTM_Info1", "Federstahl", "FRM_Federstahl"}),
@@ -121,8 +115,7 @@ Public Class WerkstoffeTests
     <Fact>
     Public Sub BlechartZeigtDickeUndInfo()
         Run(Sub()
-                Dim f = Hauptmenü()
-                Ctl(f, "TabControl1").SelectedTab = Ctl(f, "TP_Bleche")
+                Dim f = Reiter("TP_Bleche")
                 Ctl(f, "CBO_Blechart").SelectedItem = "DC04"
                 Assert.Equal("0,35 - 3,0 mm", Ctl(f, "TXT_Blechdicke").Text)
                 Assert.StartsWith("Kaltgewalztes Feinblech zum Tiefziehen", Ctl(f, "TXT_Info_Blechart").Text)
