@@ -33,7 +33,7 @@ Public Class FRM_Login
         End Try
 
         If Gefunden Then
-            ' The main menu's Closing handler ends the program, so this hidden form goes with it.
+            ' The main menu's FormClosed handler ends the program, so this hidden form goes with it.
             Me.Hide()
             FRM_Hauptmenü.Show()
         Else

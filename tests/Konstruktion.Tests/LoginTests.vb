@@ -21,6 +21,8 @@ Public Class LoginTests
                 Ctl(login, "TXT_User").Text = "admin"
                 Ctl(login, "TXT_PW").Text = "falsch"
                 Assert.Equal({"Zugriff verweigert!"}, Meldungen(Sub() Ctl(login, "BTM_Login").PerformClick()))
+                Ctl(login, "TXT_PW").Text = "ADMIN"
+                Assert.Equal({"Zugriff verweigert!"}, Meldungen(Sub() Ctl(login, "BTM_Login").PerformClick()))
                 Ctl(login, "TXT_PW").Text = ""
                 Assert.Equal({"Anwendername oder Passwort fehlt!"}, Meldungen(Sub() Ctl(login, "BTM_Login").PerformClick()))
                 Assert.True(login.Visible)
