@@ -1,6 +1,10 @@
 ''' <summary>
-''' Code side of the partial form; the controls and layout live in InitializeComponent.
+''' Window "Passfedern"; the layout is FRM_Leerfenster's.
 ''' </summary>
 Public Class FRM_Passfedern
+    Inherits FRM_Leerfenster
 
+    Public Sub New()
+        MyBase.New("Passfedern")
+    End Sub
 End Class

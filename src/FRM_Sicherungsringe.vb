@@ -1,6 +1,10 @@
 ''' <summary>
-''' Code side of the partial form; the controls and layout live in InitializeComponent.
+''' Window "Sicherungsringe"; the layout is FRM_Leerfenster's.
 ''' </summary>
 Public Class FRM_Sicherungsringe
+    Inherits FRM_Leerfenster
 
+    Public Sub New()
+        MyBase.New("Sicherungsringe")
+    End Sub
 End Class

@@ -1,5 +1,5 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
-Partial Class FRM_NeuDichte
+Partial Class FRM_Werkstoffinfo
     Inherits System.Windows.Forms.Form
 
     'Das Formular überschreibt den Löschvorgang, um die Komponentenliste zu bereinigen.
@@ -22,20 +22,43 @@ Partial Class FRM_NeuDichte
     'Das Bearbeiten mit dem Code-Editor ist nicht möglich.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
+        Me.Label1 = New System.Windows.Forms.Label()
+        Me.LBL_Ueberschrift = New System.Windows.Forms.Label()
         Me.SuspendLayout()
         '
-        'FRM_NeuDichte
+        'Label1
+        '
+        Me.Label1.AutoSize = True
+        Me.Label1.Font = New System.Drawing.Font("Calibri", 14.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label1.Location = New System.Drawing.Point(25, 75)
+        Me.Label1.Name = "Label1"
+        Me.Label1.TabIndex = 0
+        '
+        'LBL_Ueberschrift
+        '
+        Me.LBL_Ueberschrift.AutoSize = True
+        Me.LBL_Ueberschrift.Font = New System.Drawing.Font("Calibri", 15.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LBL_Ueberschrift.Location = New System.Drawing.Point(25, 30)
+        Me.LBL_Ueberschrift.Name = "LBL_Ueberschrift"
+        Me.LBL_Ueberschrift.TabIndex = 1
+        '
+        'FRM_Werkstoffinfo
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(8.0!, 18.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(1067, 623)
+        Me.BackColor = System.Drawing.SystemColors.ControlLight
+        Me.ClientSize = New System.Drawing.Size(519, 266)
+        Me.Controls.Add(Me.LBL_Ueberschrift)
+        Me.Controls.Add(Me.Label1)
         Me.Font = New System.Drawing.Font("Calibri", 11.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
         Me.Margin = New System.Windows.Forms.Padding(4)
-        Me.Name = "FRM_NeuDichte"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "Neue Dichte"
         Me.ResumeLayout(False)
+        Me.PerformLayout()
 
     End Sub
+
+    Friend WithEvents Label1 As Label
+    Friend WithEvents LBL_Ueberschrift As Label
 End Class
