@@ -28,7 +28,7 @@ Public Class FRM_Berechnungen_Flächen
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         Finally
-            con.Dispose()
+            con.Close()
         End Try
 
         CBO_WerkstoffDB.Select()                'Um den verdeckten Cursor in der CB Werkstoff wegzubekommen
@@ -114,7 +114,7 @@ Public Class FRM_Berechnungen_Flächen
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         Finally
-            con.Dispose()
+            con.Close()
         End Try
     End Sub
 End Class

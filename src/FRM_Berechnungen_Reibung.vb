@@ -33,7 +33,7 @@ Public Class FRM_Berechnungen_Reibung
             MessageBox.Show(ex.Message)
 
         Finally
-            con.Dispose()
+            con.Close()
         End Try
     End Sub
 
@@ -59,7 +59,7 @@ Public Class FRM_Berechnungen_Reibung
             MessageBox.Show(ex.Message)
 
         Finally
-            con.Dispose()
+            con.Close()
         End Try
     End Sub
 
@@ -162,7 +162,7 @@ Public Class FRM_Berechnungen_Reibung
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         Finally
-            con.Dispose()
+            con.Close()
         End Try
     End Sub
 
@@ -256,7 +256,7 @@ Public Class FRM_Berechnungen_Reibung
         Catch ex As MySqlException
             MessageBox.Show(ex.Message)
         Finally
-            con.Dispose()
+            con.Close()
         End Try
 
         MessageBox.Show("Werkstoffpaarung wurde angelegt!")

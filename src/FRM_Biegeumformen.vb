@@ -29,7 +29,7 @@ Public Class FRM_Biegeumformen
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         Finally
-            con.Dispose()
+            con.Close()
         End Try
         'Ausgleichwerte Ausgleichwert v
         Try
@@ -46,7 +46,7 @@ Public Class FRM_Biegeumformen
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         Finally
-            con.Dispose()
+            con.Close()
         End Try
         'Startwerte aus den Textboxen
         Sa = Convert.ToDecimal(TXT_a.Text)
@@ -81,7 +81,7 @@ Public Class FRM_Biegeumformen
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         Finally
-            con.Dispose()
+            con.Close()
         End Try
     End Sub
 
@@ -107,7 +107,7 @@ Public Class FRM_Biegeumformen
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         Finally
-            con.Dispose()
+            con.Close()
         End Try
     End Sub
 

@@ -91,7 +91,7 @@ Partial Public Class FRM_Hauptmenü
             ' The error is only shown; Load goes on with the user list.
             MessageBox.Show(ex.Message)
         Finally
-            con.Dispose()
+            con.Close()
         End Try
 
         'USER COMBO BOX
@@ -114,7 +114,7 @@ Partial Public Class FRM_Hauptmenü
             MessageBox.Show(ex.Message)
 
         Finally
-            con.Dispose()
+            con.Close()
         End Try
 
         ' Each Select moves the focus, so only the last one, TXT_Suche_Sdb, is focused once Load
@@ -621,7 +621,7 @@ Partial Public Class FRM_Hauptmenü
             MessageBox.Show(ex.Message)
 
         Finally
-            con.Dispose()
+            con.Close()
         End Try
 
     End Sub
@@ -681,7 +681,7 @@ Partial Public Class FRM_Hauptmenü
             MessageBox.Show(ex.Message)
 
         Finally
-            con.Dispose()
+            con.Close()
         End Try
 
 

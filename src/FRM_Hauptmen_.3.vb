@@ -57,7 +57,7 @@ Partial Public Class FRM_Hauptmenü
         Catch ex2 As MySqlException
             MessageBox.Show(ex2.Message)
         Finally
-            con.Dispose()
+            con.Close()
         End Try
         MessageBox.Show("Daten wurden angelegt!")
         MaskeLeeren()
@@ -134,7 +134,7 @@ Partial Public Class FRM_Hauptmenü
             MessageBox.Show(ex2.Message)
 
         Finally
-            con.Dispose()
+            con.Close()
         End Try
 
         MessageBox.Show("Daten wurden geändert!")
@@ -237,7 +237,7 @@ Partial Public Class FRM_Hauptmenü
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         Finally
-            con.Dispose()
+            con.Close()
         End Try
     End Sub
 
@@ -468,7 +468,7 @@ Partial Public Class FRM_Hauptmenü
                 Catch ex As Exception
                     MessageBox.Show(ex.Message)
                 Finally
-                    con.Dispose()
+                    con.Close()
                 End Try
                 TXT_Suche_Norm.Select()
 
@@ -566,7 +566,7 @@ Partial Public Class FRM_Hauptmenü
                 Catch ex As Exception
                     MessageBox.Show(ex.Message)
                 Finally
-                    con.Dispose()
+                    con.Close()
                 End Try
 
                 If TXT_PDF_Pfad.Text = "" Then
@@ -663,7 +663,7 @@ Partial Public Class FRM_Hauptmenü
                 Catch ex As Exception
                     MessageBox.Show(ex.Message)
                 Finally
-                    con.Dispose()
+                    con.Close()
                 End Try
 
                 If TXT_PDF_Pfad.Text = "" Then

@@ -44,7 +44,7 @@ Partial Public Class FRM_Hauptmenü
             Catch myerror As MySqlException
                 MessageBox.Show(myerror.Message)
             Finally
-                con.Dispose()
+                con.Close()
             End Try
 
             MessageBox.Show("Daten wurden geändert!")
@@ -100,7 +100,7 @@ Partial Public Class FRM_Hauptmenü
             Catch myerror As MySqlException
                 MessageBox.Show(myerror.Message)
             Finally
-                con.Dispose()
+                con.Close()
             End Try
 
             UploadNormenNeu()
@@ -243,7 +243,7 @@ Partial Public Class FRM_Hauptmenü
         Catch myerror As MySqlException
             MessageBox.Show(myerror.Message)
         Finally
-            con.Dispose()
+            con.Close()
         End Try
 
         If TXT_PDF_Pfad.Text = "" Then
@@ -453,7 +453,7 @@ Partial Public Class FRM_Hauptmenü
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         Finally
-            con.Dispose()
+            con.Close()
         End Try
 
     End Sub
@@ -656,7 +656,7 @@ Partial Public Class FRM_Hauptmenü
         Catch myerror As MySqlException
             MessageBox.Show(myerror.Message)
         Finally
-            con.Dispose()
+            con.Close()
         End Try
 
         'Textfields Readonly
@@ -763,7 +763,7 @@ Partial Public Class FRM_Hauptmenü
             Catch myerror As MySqlException
                 MessageBox.Show(myerror.Message)
             Finally
-                con.Dispose()
+                con.Close()
             End Try
 
             CBO_User.Items.Clear()
@@ -807,7 +807,7 @@ Partial Public Class FRM_Hauptmenü
             Catch ex As Exception
                 MessageBox.Show(ex.Message)
             Finally
-                con.Dispose()
+                con.Close()
             End Try
 
             TXT_Passwort_Admin.Focus()

@@ -24,7 +24,7 @@ Partial Public Class FRM_Hauptmenü
         Catch ex As MySql.Data.MySqlClient.MySqlException
             MessageBox.Show(ex.Message)
         Finally
-            con.Dispose()
+            con.Close()
         End Try
 
         CBO_User.Text = ""
@@ -69,7 +69,7 @@ Partial Public Class FRM_Hauptmenü
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         Finally
-            con.Dispose()
+            con.Close()
         End Try
         TXT_Passwort_Admin.Text = ""
         MessageBox.Show("Anwender wurde gelöscht!")
@@ -103,7 +103,7 @@ Partial Public Class FRM_Hauptmenü
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         Finally
-            con.Dispose()
+            con.Close()
         End Try
     End Sub
     Private Sub Deutsch_TextChanged(sender As Object, e As EventArgs) Handles TXT_Suche_Deutsch.TextChanged
@@ -126,7 +126,7 @@ Partial Public Class FRM_Hauptmenü
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         Finally
-            con.Dispose()
+            con.Close()
         End Try
 
     End Sub
@@ -175,7 +175,7 @@ Partial Public Class FRM_Hauptmenü
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         Finally
-            con.Dispose()
+            con.Close()
         End Try
     End Sub
     ''' <summary>

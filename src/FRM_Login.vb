@@ -29,7 +29,7 @@ Public Class FRM_Login
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         Finally
-            con.Dispose()
+            con.Close()
         End Try
 
         If Gefunden Then

@@ -29,7 +29,7 @@ Public Class FRM_Motoren
         Catch myerror As Exception
             MessageBox.Show(myerror.Message)
         Finally
-            con.Dispose()
+            con.Close()
         End Try
     End Sub
 
@@ -115,7 +115,7 @@ Public Class FRM_Motoren
         Catch myerror As Exception
             MessageBox.Show(myerror.Message)
         Finally
-            con.Dispose()
+            con.Close()
         End Try
     End Sub
 
@@ -143,7 +143,7 @@ Public Class FRM_Motoren
         Catch myerror As MySqlException
             MessageBox.Show(myerror.Message)
         Finally
-            con.Dispose()
+            con.Close()
         End Try
         MessageBox.Show("Daten wurden angelegt!")
         MaskeLeeren()
@@ -184,7 +184,7 @@ Public Class FRM_Motoren
         Catch myerror As MySqlException
             MessageBox.Show(myerror.Message)
         Finally
-            con.Dispose()
+            con.Close()
         End Try
         MessageBox.Show("Daten wurden angelegt!")
         MaskeLeeren()

@@ -45,7 +45,7 @@ Public Class FRM_Schrauben
         Catch ex As MySqlException
             MessageBox.Show(ex.Message)
         Finally
-            con.Dispose()
+            con.Close()
         End Try
         ' Focus returns to the type list for the next lookup.
         CBO_Schraubenart.Select()
@@ -93,7 +93,7 @@ Public Class FRM_Schrauben
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         Finally
-            con.Dispose()
+            con.Close()
         End Try
     End Sub
 
@@ -186,7 +186,7 @@ Public Class FRM_Schrauben
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         Finally
-            con.Dispose()
+            con.Close()
         End Try
 
         'öffnen der SQL Tabelle tbl_schrauben und suchen aller möglichen Gewindetypen
@@ -210,7 +210,7 @@ Public Class FRM_Schrauben
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         Finally
-            con.Dispose()
+            con.Close()
         End Try
 
 
@@ -245,7 +245,7 @@ Public Class FRM_Schrauben
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         Finally
-            con.Dispose()
+            con.Close()
         End Try
 
         'DataGridView
@@ -314,7 +314,7 @@ Public Class FRM_Schrauben
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         Finally
-            con.Dispose()
+            con.Close()
         End Try
 
         'ComboBox.Gewinde anlegen
@@ -331,7 +331,7 @@ Public Class FRM_Schrauben
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         Finally
-            con.Dispose()
+            con.Close()
         End Try
 
         'ComboBox.Länge anlegen
@@ -350,7 +350,7 @@ Public Class FRM_Schrauben
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         Finally
-            con.Dispose()
+            con.Close()
         End Try
 
         TXT_Gewicht.Select()
@@ -404,7 +404,7 @@ Public Class FRM_Schrauben
         Catch ex As MySqlException
             MessageBox.Show(ex.Message)
         Finally
-            con.Dispose()
+            con.Close()
         End Try
 
         ' Nach dem Speichern Maske Deaktivieren und die DGV neu anlegen
@@ -439,7 +439,7 @@ Public Class FRM_Schrauben
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         Finally
-            con.Dispose()
+            con.Close()
         End Try
 
         ' Vorgabe entsprechenden Buchstaben für neue Schraubenart
@@ -474,7 +474,7 @@ Public Class FRM_Schrauben
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         Finally
-            con.Dispose()
+            con.Close()
         End Try
     End Sub
 
@@ -552,7 +552,7 @@ Public Class FRM_Schrauben
             Catch ex As Exception
                 MessageBox.Show(ex.Message)
             Finally
-                con.Dispose()
+                con.Close()
             End Try
         End If
     End Sub
@@ -596,7 +596,7 @@ Public Class FRM_Schrauben
             Catch ex As Exception
                 MessageBox.Show(ex.Message)
             Finally
-                con.Dispose()
+                con.Close()
             End Try
         End If
     End Sub
@@ -623,7 +623,7 @@ Public Class FRM_Schrauben
             Catch ex As Exception
                 MessageBox.Show(ex.Message)
             Finally
-                con.Dispose()
+                con.Close()
             End Try
         End If
     End Sub
@@ -651,7 +651,7 @@ Public Class FRM_Schrauben
             Catch ex As Exception
                 MessageBox.Show(ex.Message)
             Finally
-                con.Dispose()
+                con.Close()
             End Try
         End If
     End Sub

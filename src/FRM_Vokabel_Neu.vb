@@ -28,7 +28,7 @@ Public Class FRM_Vokabel_Neu
         Catch ex As MySqlException
             MessageBox.Show(ex.Message)
         Finally
-            con.Dispose()
+            con.Close()
         End Try
 
         MessageBox.Show("Daten wurden angelegt!")
