@@ -255,6 +255,7 @@ Public Class FRM_Berechnungen_Reibung
             con.Close()
         Catch ex As MySqlException
             MessageBox.Show(ex.Message)
+            Exit Sub
         Finally
             con.Close()
         End Try

@@ -56,6 +56,7 @@ Partial Public Class FRM_Hauptmenü
             con.Close()
         Catch ex2 As MySqlException
             MessageBox.Show(ex2.Message)
+            Exit Sub
         Finally
             con.Close()
         End Try
@@ -132,6 +133,7 @@ Partial Public Class FRM_Hauptmenü
             con.Close()
         Catch ex2 As MySqlException
             MessageBox.Show(ex2.Message)
+            Exit Sub
 
         Finally
             con.Close()

@@ -43,6 +43,7 @@ Partial Public Class FRM_Hauptmenü
                 con.Close()
             Catch myerror As MySqlException
                 MessageBox.Show(myerror.Message)
+                Exit Sub
             Finally
                 con.Close()
             End Try
@@ -99,6 +100,7 @@ Partial Public Class FRM_Hauptmenü
                 con.Close()
             Catch myerror As MySqlException
                 MessageBox.Show(myerror.Message)
+                Exit Sub
             Finally
                 con.Close()
             End Try
@@ -242,6 +244,11 @@ Partial Public Class FRM_Hauptmenü
             con.Close()
         Catch myerror As MySqlException
             MessageBox.Show(myerror.Message)
+            ' Nothing was saved, so the entry stays open for another try.
+            BTM_Normen_Save2.Enabled = True
+            BTM_Normen_Cancel2.Enabled = True
+            BTM_PDF_Anhang.Enabled = True
+            Exit Sub
         Finally
             con.Close()
         End Try
@@ -655,6 +662,7 @@ Partial Public Class FRM_Hauptmenü
             con.Close()
         Catch myerror As MySqlException
             MessageBox.Show(myerror.Message)
+            Exit Sub
         Finally
             con.Close()
         End Try
@@ -762,6 +770,7 @@ Partial Public Class FRM_Hauptmenü
                 con.Close()
             Catch myerror As MySqlException
                 MessageBox.Show(myerror.Message)
+                Exit Sub
             Finally
                 con.Close()
             End Try

@@ -19,10 +19,16 @@ Partial Public Class FRM_Hauptmenü
             ' string.
             myCmd.Parameters.AddWithValue("@ID_Login", TXT_ID_Login.Text)
             LESEN = myCmd.ExecuteReader
+            ' An account that is already gone deletes nothing and is not reported as deleted.
+            If LESEN.RecordsAffected = 0 Then
+                MessageBox.Show("Anwender wurde nicht gefunden!")
+                Exit Sub
+            End If
             con.Close()
 
         Catch ex As MySql.Data.MySqlClient.MySqlException
             MessageBox.Show(ex.Message)
+            Exit Sub
         Finally
             con.Close()
         End Try

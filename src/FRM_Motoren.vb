@@ -142,6 +142,7 @@ Public Class FRM_Motoren
             con.Close()
         Catch myerror As MySqlException
             MessageBox.Show(myerror.Message)
+            Exit Sub
         Finally
             con.Close()
         End Try
@@ -183,6 +184,7 @@ Public Class FRM_Motoren
             con.Close()
         Catch myerror As MySqlException
             MessageBox.Show(myerror.Message)
+            Exit Sub
         Finally
             con.Close()
         End Try

@@ -403,6 +403,7 @@ Public Class FRM_Schrauben
 
         Catch ex As MySqlException
             MessageBox.Show(ex.Message)
+            Exit Sub
         Finally
             con.Close()
         End Try

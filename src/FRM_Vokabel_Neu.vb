@@ -27,6 +27,7 @@ Public Class FRM_Vokabel_Neu
             con.Close()
         Catch ex As MySqlException
             MessageBox.Show(ex.Message)
+            Exit Sub
         Finally
             con.Close()
         End Try

@@ -10,12 +10,17 @@ Public Class BerechnungenTests
                 Dim begriff = Neu("Begriff")
                 Ctl(f, "BTM_anlegen").PerformClick()
                 Ctl(f, "TXT_Begriff").Text = begriff
+                Ctl(f, "TXT_Motoren_Begriffe").Text = Zulang
+                Assert.StartsWith("Data too long", Assert.Single(Meldungen(Sub() Ctl(f, "BTM_Save").PerformClick())))
+                Assert.Equal(begriff, Ctl(f, "TXT_Begriff").Text)
                 Ctl(f, "TXT_Motoren_Begriffe").Text = "alt"
                 Assert.Equal({"Daten wurden angelegt!"}, Meldungen(Sub() Ctl(f, "BTM_Save").PerformClick()))
                 Assert.Contains(begriff, Einträge(Ctl(f, "CBO_Begriffe_Motor").Items))
 
                 Ctl(f, "CBO_Begriffe_Motor").SelectedItem = begriff
                 Ctl(f, "BTM_Change").PerformClick()
+                Ctl(f, "TXT_Motoren_Begriffe").Text = Zulang
+                Assert.StartsWith("Data too long", Assert.Single(Meldungen(Sub() Ctl(f, "BTM_SaveChange").PerformClick())))
                 Ctl(f, "TXT_Motoren_Begriffe").Text = "neu"
                 Meldungen(Sub() Ctl(f, "BTM_SaveChange").PerformClick())
                 Ctl(f, "CBO_Begriffe_Motor").SelectedItem = begriff
@@ -113,8 +118,11 @@ Public Class BerechnungenTests
 
                 Dim paarung = Neu("Paarung")
                 Ctl(f, "BTM_Neu").PerformClick()
-                Ctl(f, "TXT_Werkstoffpaarung").Text = paarung
                 Ctl(f, "TXT_H_trocken").Text = "0,3"
+                Ctl(f, "TXT_Werkstoffpaarung").Text = Zulang
+                Assert.StartsWith("Data too long", Assert.Single(Meldungen(Sub() Ctl(f, "BTM_Save").PerformClick())))
+                Assert.Equal("0.3", Ctl(f, "TXT_H_trocken").Text)
+                Ctl(f, "TXT_Werkstoffpaarung").Text = paarung
                 Assert.Equal({"Werkstoffpaarung wurde angelegt!"}, Meldungen(Sub() Ctl(f, "BTM_Save").PerformClick()))
                 Assert.Equal("0.3", Wert("SELECT Haftreibung_trocken FROM tbl_reibung WHERE Werkstoffe = @p0", paarung))
                 Assert.Contains(paarung, Einträge(Ctl(f, "CBO_Werkstoffpaarung").Items))

@@ -104,6 +104,11 @@ Public Class EnglischAdminTests
                 ' Saving emptied the combo's text; .NET then drops the selection, Mono keeps it.
                 Ctl(f, "CBO_User").SelectedIndex = -1
                 Ctl(f, "CBO_User").SelectedItem = name
+                ' Another admin deleted the account meanwhile: nothing is reported as deleted.
+                Dim id = Wert("SELECT ID_Login FROM tbl_00 WHERE User = @p0", name)
+                Wert("DELETE FROM tbl_00 WHERE ID_Login = @p0", id)
+                Assert.Equal({"Anwender wurde nicht gefunden!"}, Meldungen(Sub() Ctl(f, "BTM_Delete_Admin").PerformClick()))
+                Wert("INSERT INTO tbl_00 SET ID_Login = @p0, User = @p1, App = 'Konstruktionstool'", id, name)
                 Assert.Equal({"Anwender wurde gelöscht!"}, Meldungen(Sub() Ctl(f, "BTM_Delete_Admin").PerformClick()))
                 Assert.Equal(0L, Wert("SELECT COUNT(*) FROM tbl_00 WHERE User = @p0", name))
                 Assert.DoesNotContain(name, Einträge(Ctl(f, "CBO_User").Items))

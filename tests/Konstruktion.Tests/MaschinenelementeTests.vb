@@ -71,11 +71,14 @@ Public Class MaschinenelementeTests
                 Assert.Equal("e", Ctl(f, "LBL_dk").Text)
                 Ctl(f, "CBO_GewindeNeu").SelectedItem = "M12"
                 Ctl(f, "CBO_LängeNeu").SelectedItem = "60 mm"
-                Ctl(f, "TXT_Gewicht").Text = gewicht
                 Ctl(f, "TXT_dk").Text = "20,03"
                 Ctl(f, "TXT_k").Text = "7,5"
                 Ctl(f, "TXT_s").Text = "18"
                 Ctl(f, "TXT_b_a").Text = "4"
+                Ctl(f, "TXT_Gewicht").Text = Zulang
+                Assert.StartsWith("Data too long", Assert.Single(Meldungen(Sub() Ctl(f, "BTM_Save").PerformClick())))
+                Assert.Equal("20.03", Ctl(f, "TXT_dk").Text)
+                Ctl(f, "TXT_Gewicht").Text = gewicht
                 Assert.Equal({"Schraube wurde angelegt!"}, Meldungen(Sub() Ctl(f, "BTM_Save").PerformClick()))
 
                 Assert.Equal(zeilen + 1, Ctl(f, "DGV").Rows.Count)

@@ -74,6 +74,11 @@ Public Class NormenTests
     Public Sub NeueNormOhneUndMitPdf()
         Run(Sub()
                 Dim f = Reiter("TP_Normen")
+                Ctl(f, "BTM_Neue_Norm").PerformClick()
+                Ctl(f, "TXT_Thema").Text = Zulang
+                Assert.StartsWith("Data too long", Assert.Single(Meldungen(Sub() Ctl(f, "BTM_Normen_Save2").PerformClick())))
+                Assert.True(Ctl(f, "BTM_Normen_Save2").Enabled)
+                Ctl(f, "BTM_Normen_Cancel2").PerformClick()
                 For Each mitPdf In {False, True}
                     Dim norm = Neu("8")
                     Ctl(f, "BTM_Neue_Norm").PerformClick()

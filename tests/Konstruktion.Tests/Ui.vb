@@ -145,6 +145,9 @@ Public Module Ui
         End Using
     End Function
 
+    ''' <summary>A text longer than the database's columns take: saving it fails.</summary>
+    Public ReadOnly Zulang As New String("x"c, 256)
+
     ''' <summary>A name that no earlier run has stored.</summary>
     Public Function Neu(präfix As String) As String
         Return präfix & Date.Now.Ticks.ToString().Substring(8)

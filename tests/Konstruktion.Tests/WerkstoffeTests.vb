@@ -41,6 +41,10 @@ Public Class WerkstoffeTests
                 Ctl(f, "TXT_Re").Text = "355"
                 Ctl(f, "CBO_Prefix_Rm").SelectedItem = "≈"
                 Ctl(f, "TXT_Rm").Text = "510"
+                Ctl(f, "TXT_Verwendung").Text = Zulang
+                Assert.StartsWith("Data too long", Assert.Single(Meldungen(Sub() Ctl(f, "BTM_Save").PerformClick())))
+                Assert.Equal(name, Ctl(f, "TXT_Werkstoff").Text)
+                Ctl(f, "TXT_Verwendung").Text = ""
                 Assert.Equal({"Daten wurden angelegt!"}, Meldungen(Sub() Ctl(f, "BTM_Save").PerformClick()))
                 Assert.Equal(">=  355", Wert("SELECT Re FROM tbl_werkstoffe WHERE Werkstoff = @p0", name))
                 Assert.Equal("≈  510", Wert("SELECT Rm FROM tbl_werkstoffe WHERE Werkstoff = @p0", name))
@@ -70,6 +74,8 @@ Public Class WerkstoffeTests
                 Ctl(f, "TXT_Passwort").Text = "15963"
                 Taste(Ctl(f, "TXT_Passwort"), Keys.Enter)
                 Assert.False(Ctl(f, "TXT_Verwendung").ReadOnly)
+                Ctl(f, "TXT_Verwendung").Text = Zulang
+                Assert.StartsWith("Data too long", Assert.Single(Meldungen(Sub() Ctl(f, "BTM_SaveChange").PerformClick())))
                 Ctl(f, "TXT_Verwendung").Text = "Blattfedern"
                 Assert.Equal({"Daten wurden geändert!"}, Meldungen(Sub() Ctl(f, "BTM_SaveChange").PerformClick()))
                 Assert.Equal("Blattfedern", Wert("SELECT Verwendung FROM tbl_werkstoffe WHERE Werkstoff = @p0", name))
