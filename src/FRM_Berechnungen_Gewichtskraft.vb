@@ -34,8 +34,9 @@ Public Class FRM_Berechnungen_Gewichtskraft
 
         ' Text to Decimal, Berechnung durchführen
         Try
-            ' Unparsable or empty text counts as 0, so the result shows 0 instead of throwing.
-            m = Convert.ToDecimal(TXT_Masse.Text)
+            ' Unparsable or empty text counts as 0, so the result shows 0 instead of throwing. A
+            ' point typed as decimal mark counts like the comma.
+            m = Convert.ToDecimal(Replace(TXT_Masse.Text, ".", ","))
         Catch ex As Exception
             m = 0
         End Try
@@ -50,7 +51,7 @@ Public Class FRM_Berechnungen_Gewichtskraft
 
         ' Text to Decimal, Berechnung durchführen
         Try
-            g = Convert.ToDecimal(TXT_Erdbeschleunigung.Text)
+            g = Convert.ToDecimal(Replace(TXT_Erdbeschleunigung.Text, ".", ","))
         Catch ex As Exception
             g = 0
         End Try

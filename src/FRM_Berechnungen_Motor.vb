@@ -83,28 +83,35 @@ Public Class FRM_Berechnungen_Motor
 
         If Me.TXT_P2_Wirkungsgrad.Text = "" Or Me.TXT_U_Wirkungsgrad.Text = "" Or Me.TXT_I_Wirkungsgrad.Text = "" Or Me.TXT_Phi_Wirkungsgrad.Text = "" Then
             Me.TXT_n_Wirkungsgrad.Text = ""
+            Me.TXT_Prozent.Text = ""
         Else
             Dim P2 As Double
             Dim phi As Decimal
             Dim P1 As Double
             Dim n As Double
 
-            ' Each text must convert to a number in the current culture, otherwise the conversion
-            ' throws.
-            P2 = Me.TXT_P2_Wirkungsgrad.Text
-            U = Me.TXT_U_Wirkungsgrad.Text
-            I = Me.TXT_I_Wirkungsgrad.Text
-            phi = Me.TXT_Phi_Wirkungsgrad.Text
-            ' Three-phase input power in kW: √3 · U · I · cos φ / 1000. Example: 400 V, 10 A and
-            ' 0.85 give 5.889, stored as 5.89. η is then computed from this rounded P1.
-            P1 = Format(Math.Sqrt(3) * U * I * phi * 0.001, "#,##0.00")
-            ' η is kept as a ratio rounded to two places, so the percentage box shows whole
-            ' percent, e.g. 5 / 5.89 = 0.849 → 0.85 → 85.
-            n = Format(P2 / P1, "#,##0.00")
-            Me.TXT_P1.Text = P1
+            ' Each text must convert to a number in the current culture; a text that does not,
+            ' such as a lone minus sign, leaves the results empty.
+            Try
+                P2 = Me.TXT_P2_Wirkungsgrad.Text
+                U = Me.TXT_U_Wirkungsgrad.Text
+                I = Me.TXT_I_Wirkungsgrad.Text
+                phi = Me.TXT_Phi_Wirkungsgrad.Text
+                ' Three-phase input power in kW: √3 · U · I · cos φ / 1000. Example: 400 V, 10 A
+                ' and 0.85 give 5.889, stored as 5.89. η is then computed from this rounded P1.
+                P1 = Format(Math.Sqrt(3) * U * I * phi * 0.001, "#,##0.00")
+                ' η is kept as a ratio rounded to two places, so the percentage box shows whole
+                ' percent, e.g. 5 / 5.89 = 0.849 → 0.85 → 85.
+                n = Format(P2 / P1, "#,##0.00")
+                Me.TXT_P1.Text = P1
 
-            Me.TXT_n_Wirkungsgrad.Text = n
-            Me.TXT_Prozent.Text = n * 100
+                Me.TXT_n_Wirkungsgrad.Text = n
+                Me.TXT_Prozent.Text = n * 100
+            Catch ex As Exception
+                Me.TXT_P1.Text = ""
+                Me.TXT_n_Wirkungsgrad.Text = ""
+                Me.TXT_Prozent.Text = ""
+            End Try
         End If
     End Sub
     '------------------------------------------- Berechnung M -------------------------------------------
@@ -113,14 +120,18 @@ Public Class FRM_Berechnungen_Motor
         If Me.TXT_n_Drehmoment.Text = "" Or Me.TXT_P2_Drehmoment.Text = "" Then
             Me.TXT_M_Drehmoment.Text = ""
         Else
-            P2 = Me.TXT_P2_Drehmoment.Text
-            n = Me.TXT_n_Drehmoment.Text
-            w = 2 * Math.PI * n
-            ' w is 2π·n with n in min-1, not rad/s, hence the factor 60. P2 in W gives M in Nm.
-            ' Example: 1500 W at 1450 min-1 gives 9.88 Nm. A speed of 0 makes w zero, and the
-            ' Decimal division throws.
-            M = Format(P2 * 60 / w, "#,##0.00")
-            Me.TXT_M_Drehmoment.Text = M
+            Try
+                P2 = Me.TXT_P2_Drehmoment.Text
+                n = Me.TXT_n_Drehmoment.Text
+                w = 2 * Math.PI * n
+                ' w is 2π·n with n in min-1, not rad/s, hence the factor 60. P2 in W gives M in
+                ' Nm. Example: 1500 W at 1450 min-1 gives 9.88 Nm. A speed of 0 makes w zero, and
+                ' like a text that is no number it leaves M empty.
+                M = Format(P2 * 60 / w, "#,##0.00")
+                Me.TXT_M_Drehmoment.Text = M
+            Catch ex As Exception
+                Me.TXT_M_Drehmoment.Text = ""
+            End Try
         End If
     End Sub
     '------------------------------------------- Berechnung J -------------------------------------------
@@ -128,12 +139,16 @@ Public Class FRM_Berechnungen_Motor
         If Me.TXT_m_Trägheitsmoment.Text = "" Or Me.TXT_r_Trägheitsmoment.Text = "" Then
             Me.TXT_J_Trägheitsmoment.Text = ""
         Else
-            mMasse = Me.TXT_m_Trägheitsmoment.Text
-            r = Me.TXT_r_Trägheitsmoment.Text
-            ' Solid-cylinder formula ½·m·r², rounded to three places. Example: 10 kg at 0.1 m
-            ' gives 0.050 kg m².
-            J = Format(0.5 * mMasse * (r ^ 2), "#,##0.000")
-            Me.TXT_J_Trägheitsmoment.Text = J
+            Try
+                mMasse = Me.TXT_m_Trägheitsmoment.Text
+                r = Me.TXT_r_Trägheitsmoment.Text
+                ' Solid-cylinder formula ½·m·r², rounded to three places. Example: 10 kg at 0.1 m
+                ' gives 0.050 kg m².
+                J = Format(0.5 * mMasse * (r ^ 2), "#,##0.000")
+                Me.TXT_J_Trägheitsmoment.Text = J
+            Catch ex As Exception
+                Me.TXT_J_Trägheitsmoment.Text = ""
+            End Try
         End If
     End Sub
 

@@ -131,7 +131,7 @@ Public Class FRM_Biegeumformen
     Private Sub CBO_s_v_SelectedIndexChanged(sender As Object, e As EventArgs) Handles CBO_s_v.SelectedIndexChanged
         Auswahl_v()
         TXT_s_v.Text = CBO_s_v.Text
-        Berechnung_Länge2()
+        If Wb > 0 And Wb <= 90 Then Berechnung_Länge2() Else Berechnung_Länge3()
     End Sub
 
     Private Sub CBO_r_SelectedIndexChanged(sender As Object, e As EventArgs) Handles CBO_r.SelectedIndexChanged
@@ -143,7 +143,7 @@ Public Class FRM_Biegeumformen
             Auswahl_v()
         End If
         TXT_r_v.Text = CBO_r.Text
-        Berechnung_Länge2()
+        If Wb > 0 And Wb <= 90 Then Berechnung_Länge2() Else Berechnung_Länge3()
     End Sub
 
     Private Sub TXT_a_TextChanged(sender As Object, e As EventArgs) Handles TXT_a.TextChanged
@@ -183,9 +183,10 @@ Public Class FRM_Biegeumformen
     End Sub
 
     ''' <summary>
-    ''' Also wired to TXT_Wb, so changing β recalculates the 90° length as well.
+    ''' Also wired to TXT_Wb and TXT_v, so changing β or a new table value v recalculates the 90°
+    ''' length as well.
     ''' </summary>
-    Private Sub TXT_n_TextChanged(sender As Object, e As EventArgs) Handles TXT_n.TextChanged, TXT_Wb.TextChanged
+    Private Sub TXT_n_TextChanged(sender As Object, e As EventArgs) Handles TXT_n.TextChanged, TXT_Wb.TextChanged, TXT_v.TextChanged
         Try
             n = Convert.ToDecimal(TXT_n.Text)
         Catch ex As Exception
@@ -201,7 +202,7 @@ Public Class FRM_Biegeumformen
         Catch ex As Exception
             Sa2 = 0
         End Try
-        If TXT_Wb.Text > 0 And TXT_Wb.Text <= 90 Then
+        If Wb > 0 And Wb <= 90 Then
             Berechnung_Länge2()
         Else
             Berechnung_Länge3()
@@ -214,7 +215,7 @@ Public Class FRM_Biegeumformen
         Catch ex As Exception
             Sb2 = 0
         End Try
-        If TXT_Wb.Text > 0 And TXT_Wb.Text <= 90 Then
+        If Wb > 0 And Wb <= 90 Then
             Berechnung_Länge2()
         Else
             Berechnung_Länge3()
@@ -237,7 +238,7 @@ Public Class FRM_Biegeumformen
 
         ' β in (0, 90] uses the formula without tangent. β = 0 and β above 90 use the tangent
         ' formula.
-        If TXT_Wb.Text > 0 And TXT_Wb.Text <= 90 Then
+        If Wb > 0 And Wb <= 90 Then
             Berechnung_Länge2()
         Else
             Berechnung_Länge3()
@@ -279,7 +280,7 @@ Public Class FRM_Biegeumformen
         TXT_k.Text = k
 
         'Ausgleichwert v3
-        Wb = Convert.ToDecimal(TXT_Wb.Text)
+        Decimal.TryParse(TXT_Wb.Text, Wb)
         ' Computed with the opposite sign to the displayed formula, so TXT_v3 shows a negative
         ' value and its magnitude is taken below. Example r=1, s=1, β=90, k=0,65: π·0,5·1,325 − 4
         ' = −1,92.
@@ -321,13 +322,14 @@ Public Class FRM_Biegeumformen
 
 
         'Ausgleichwert v4
-        Wb = Convert.ToDecimal(TXT_Wb.Text)
+        Decimal.TryParse(TXT_Wb.Text, Wb)
         Dim Wb_v As Double = (180 - Wb) / 2
         ' This is the tangent of half the bend angle. For β=120 it is tan 30° ≈ 0,577.
         Dim t = Tan(Wb_v * PI / 180)
         ' Example r=1, s=1, k=0,65, β=120: 1,047·1,325 − 4·0,577 = −0,92, which is used as 0,92.
         v4 = Format((PI * Convert.ToDouble((180 - Wb) / 180) * (r_v + s_v * 0.5 * k) - 2 * (r_v + s_v) * t), "#,##0.00")
-        ' At β=0 the tangent of 90° grows without bound, so no v is displayed.
+        ' At β=0 the tangent of 90° grows without bound, so no v is displayed and the length
+        ' below shows 0,00.
         If Wb = 0 Then
             TXT_v3.Text = ""
         Else
@@ -341,7 +343,7 @@ Public Class FRM_Biegeumformen
 
         'Gestreckte Länge L2
         Dim L2 As Double = Format((Sa2 + Sb2 - v4), "#,##0.00")
-        If TXT_a2.Text = "0" Or TXT_b2.Text = "0" Or TXT_a2.Text = "" Or TXT_b2.Text = "" Then
+        If Wb = 0 Or TXT_a2.Text = "0" Or TXT_b2.Text = "0" Or TXT_a2.Text = "" Or TXT_b2.Text = "" Then
             TXT_GestrL2.Text = "0,00"
         Else
             TXT_GestrL2.Text = L2

@@ -299,6 +299,10 @@ Public Class FRM_Schrauben
         BTM_anlegen.Enabled = False
         PB_Senkung.Image = Nothing
         Aktivieren()
+        ' The pick lists are filled anew, so a panel opened again after Cancel lists each entry once.
+        CBO_Schraube.Items.Clear()
+        CBO_GewindeNeu.Items.Clear()
+        CBO_LängeNeu.Items.Clear()
 
         ' ComboBox.Schraube anlegen
         Try

@@ -44,6 +44,9 @@ Public Class BerechnungenTests
                 Assert.Equal("5,89", Ctl(f, "TXT_P1").Text)
                 Assert.Equal("0,85", Ctl(f, "TXT_n_Wirkungsgrad").Text)
                 Assert.Equal("85", Ctl(f, "TXT_Prozent").Text)
+                ' Text that is no number, or a speed of 0, gives an empty result.
+                Ctl(f, "TXT_P2_Wirkungsgrad").Text = "-"
+                Assert.Equal("", Ctl(f, "TXT_n_Wirkungsgrad").Text)
                 ' An emptied input empties the efficiency.
                 Ctl(f, "TXT_U_Wirkungsgrad").Text = ""
                 Assert.Equal("", Ctl(f, "TXT_n_Wirkungsgrad").Text)
@@ -51,12 +54,16 @@ Public Class BerechnungenTests
                 Ctl(f, "TXT_P2_Drehmoment").Text = "1500"
                 Ctl(f, "TXT_n_Drehmoment").Text = "1450"
                 Assert.Equal("9,88", Ctl(f, "TXT_M_Drehmoment").Text)
+                Ctl(f, "TXT_n_Drehmoment").Text = "0"
+                Assert.Equal("", Ctl(f, "TXT_M_Drehmoment").Text)
                 Ctl(f, "TXT_n_Drehmoment").Text = ""
                 Assert.Equal("", Ctl(f, "TXT_M_Drehmoment").Text)
 
                 Ctl(f, "TXT_m_Trägheitsmoment").Text = "10"
                 Ctl(f, "TXT_r_Trägheitsmoment").Text = "0,1"
                 Assert.Equal("0,050", Ctl(f, "TXT_J_Trägheitsmoment").Text)
+                Ctl(f, "TXT_m_Trägheitsmoment").Text = "-"
+                Assert.Equal("", Ctl(f, "TXT_J_Trägheitsmoment").Text)
                 f.Close()
             End Sub)
     End Sub
@@ -69,12 +76,13 @@ Public Class BerechnungenTests
                 Ctl(f, "CBO_s").SelectedItem = "2"
                 Assert.Equal("3", Ctl(f, "TXT_r").Text)
 
-                Ctl(f, "CBO_s_v").SelectedItem = "1"
-                Ctl(f, "CBO_r").SelectedItem = "1"
-                Assert.Equal("1,9", Ctl(f, "TXT_v").Text)
                 Ctl(f, "TXT_a").Text = "50"
                 Ctl(f, "TXT_b").Text = "30"
                 Ctl(f, "TXT_n").Text = "1"
+                ' The length follows the table value v as soon as it is loaded.
+                Ctl(f, "CBO_s_v").SelectedItem = "1"
+                Ctl(f, "CBO_r").SelectedItem = "1"
+                Assert.Equal("1,9", Ctl(f, "TXT_v").Text)
                 Assert.Equal("78,10", Ctl(f, "TXT_GestrL").Text)
 
                 Ctl(f, "TXT_a2").Text = "50"
@@ -96,6 +104,13 @@ Public Class BerechnungenTests
                 Ctl(f, "TXT_Wb").Text = "120"
                 Assert.Equal("-0,92", Ctl(f, "TXT_v3").Text)
                 Assert.Equal("79,08", Ctl(f, "TXT_GestrL2").Text)
+                ' Radius and thickness from the table keep the formula of the angle.
+                Ctl(f, "CBO_s_v").SelectedItem = "1"
+                Ctl(f, "CBO_r").SelectedItem = "1"
+                Assert.Equal("-0,92", Ctl(f, "TXT_v3").Text)
+                ' A lone minus sign while typing counts as 0.
+                Ctl(f, "TXT_Wb").Text = "-"
+                Assert.Equal("", Ctl(f, "TXT_v3").Text)
                 Ctl(f, "TXT_Wb").Text = ""
                 Assert.Equal("0", Ctl(f, "TXT_Wb").Text)
                 Assert.Equal("", Ctl(f, "TXT_v3").Text)
@@ -136,6 +151,9 @@ Public Class BerechnungenTests
                 Dim f = Öffnen("TP_Berechnungen", "BTM_Berechnung_Gewichtskraft", "FRM_Berechnungen_Gewichtskraft")
                 Ctl(f, "TXT_Masse").Text = "10"
                 Assert.Equal("98,10", Ctl(f, "TXT_Kraft").Text)
+                ' A point counts as decimal mark like the comma.
+                Ctl(f, "TXT_Masse").Text = "1.2"
+                Assert.Equal("11,77", Ctl(f, "TXT_Kraft").Text)
                 Ctl(f, "TXT_Masse").Text = ""
                 Assert.Equal("0,00", Ctl(f, "TXT_Kraft").Text)
                 f.Close()
