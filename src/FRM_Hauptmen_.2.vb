@@ -52,8 +52,8 @@ Partial Public Class FRM_Hauptmenü
 
         'AUTOCOMPLETE LOAD
         Norm_Auto()
-        ' Each of these calls opens and closes con itself and has no Try, so an error in one of
-        ' them leaves Load before the combo boxes below are filled.
+        ' Each of these calls opens and closes con itself and catches nothing, so an error in one
+        ' of them leaves Load before the combo boxes below are filled.
         WerkstoffNr_Auto()
         Werkstoff_Auto()
         Gruppe_Auto()
@@ -236,269 +236,315 @@ Partial Public Class FRM_Hauptmenü
 
     Sub WerkstoffNr_Auto()
         con.Open()
-        ' The list is added to and never cleared, so calling this method a second time adds every
-        ' entry again. With no rows the box keeps its old autocomplete settings.
-        Using sqlSuggest = New MySqlCommand("SELECT DISTINCT(Werkstoff_Nr) FROM tbl_werkstoffe", con)
-            Using suggestions As MySqlDataReader = sqlSuggest.ExecuteReader()
-                While suggestions.Read()
-                    With TXT_WerkstoffNr
-                        .AutoCompleteMode = AutoCompleteMode.Suggest
-                        .AutoCompleteCustomSource.Add(suggestions(0))
-                        .AutoCompleteSource = AutoCompleteSource.CustomSource
-                    End With
-                End While
-                suggestions.Close()
+        Try
+            ' The list is added to and never cleared, so calling this method a second time adds
+            ' every entry again. With no rows the box keeps its old autocomplete settings.
+            Using sqlSuggest = New MySqlCommand("SELECT DISTINCT(Werkstoff_Nr) FROM tbl_werkstoffe", con)
+                Using suggestions As MySqlDataReader = sqlSuggest.ExecuteReader()
+                    While suggestions.Read()
+                        With TXT_WerkstoffNr
+                            .AutoCompleteMode = AutoCompleteMode.Suggest
+                            .AutoCompleteCustomSource.Add(suggestions(0))
+                            .AutoCompleteSource = AutoCompleteSource.CustomSource
+                        End With
+                    End While
+                    suggestions.Close()
+                End Using
             End Using
-        End Using
-        con.Close()
+        Finally
+            con.Close()
+        End Try
     End Sub
 
     Sub Werkstoff_Auto()
         con.Open()
-        ' Without DISTINCT, a material stored in several rows is suggested several times.
-        Using sqlSuggest = New MySqlCommand("SELECT Werkstoff FROM tbl_werkstoffe", con)
-            Using suggestions As MySqlDataReader = sqlSuggest.ExecuteReader()
-                While suggestions.Read()
-                    With TXT_Werkstoff
-                        .AutoCompleteMode = AutoCompleteMode.Suggest
-                        .AutoCompleteCustomSource.Add(suggestions(0))
-                        .AutoCompleteSource = AutoCompleteSource.CustomSource
-                    End With
-                End While
-                suggestions.Close()
+        Try
+            ' Without DISTINCT, a material stored in several rows is suggested several times.
+            Using sqlSuggest = New MySqlCommand("SELECT Werkstoff FROM tbl_werkstoffe", con)
+                Using suggestions As MySqlDataReader = sqlSuggest.ExecuteReader()
+                    While suggestions.Read()
+                        With TXT_Werkstoff
+                            .AutoCompleteMode = AutoCompleteMode.Suggest
+                            .AutoCompleteCustomSource.Add(suggestions(0))
+                            .AutoCompleteSource = AutoCompleteSource.CustomSource
+                        End With
+                    End While
+                    suggestions.Close()
+                End Using
             End Using
-        End Using
-        con.Close()
+        Finally
+            con.Close()
+        End Try
     End Sub
 
     Sub Gruppe_Auto()
         con.Open()
-        Using sqlSuggest = New MySqlCommand("SELECT DISTINCT(Gruppe) FROM tbl_werkstoffe", con)
-            Using suggestions As MySqlDataReader = sqlSuggest.ExecuteReader()
-                While suggestions.Read()
-                    With TXT_Gruppe
-                        .AutoCompleteMode = AutoCompleteMode.Suggest
-                        .AutoCompleteCustomSource.Add(suggestions(0))
-                        .AutoCompleteSource = AutoCompleteSource.CustomSource
-                    End With
-                End While
-                suggestions.Close()
+        Try
+            Using sqlSuggest = New MySqlCommand("SELECT DISTINCT(Gruppe) FROM tbl_werkstoffe", con)
+                Using suggestions As MySqlDataReader = sqlSuggest.ExecuteReader()
+                    While suggestions.Read()
+                        With TXT_Gruppe
+                            .AutoCompleteMode = AutoCompleteMode.Suggest
+                            .AutoCompleteCustomSource.Add(suggestions(0))
+                            .AutoCompleteSource = AutoCompleteSource.CustomSource
+                        End With
+                    End While
+                    suggestions.Close()
+                End Using
             End Using
-        End Using
-        con.Close()
+        Finally
+            con.Close()
+        End Try
     End Sub
 
 
     Sub Gruppe2_Auto()
         con.Open()
-        Using sqlSuggest = New MySqlCommand("SELECT DISTINCT(Gruppe2) FROM tbl_werkstoffe", con)
-            Using suggestions As MySqlDataReader = sqlSuggest.ExecuteReader()
-                While suggestions.Read()
-                    With TXT_Gruppe2
-                        .AutoCompleteMode = AutoCompleteMode.Suggest
-                        .AutoCompleteCustomSource.Add(suggestions(0))
-                        .AutoCompleteSource = AutoCompleteSource.CustomSource
-                    End With
-                End While
-                suggestions.Close()
+        Try
+            Using sqlSuggest = New MySqlCommand("SELECT DISTINCT(Gruppe2) FROM tbl_werkstoffe", con)
+                Using suggestions As MySqlDataReader = sqlSuggest.ExecuteReader()
+                    While suggestions.Read()
+                        With TXT_Gruppe2
+                            .AutoCompleteMode = AutoCompleteMode.Suggest
+                            .AutoCompleteCustomSource.Add(suggestions(0))
+                            .AutoCompleteSource = AutoCompleteSource.CustomSource
+                        End With
+                    End While
+                    suggestions.Close()
+                End Using
             End Using
-        End Using
-        con.Close()
+        Finally
+            con.Close()
+        End Try
     End Sub
 
     Sub Norm_Auto()
         con.Open()
-        Using sqlSuggest = New MySqlCommand("SELECT DISTINCT(Norm) FROM tbl_werkstoffe", con)
-            Using suggestions As MySqlDataReader = sqlSuggest.ExecuteReader()
-                While suggestions.Read()
-                    With TXT_Norm
-                        .AutoCompleteMode = AutoCompleteMode.Suggest
-                        .AutoCompleteCustomSource.Add(suggestions(0))
-                        .AutoCompleteSource = AutoCompleteSource.CustomSource
-                    End With
-                End While
-                suggestions.Close()
+        Try
+            Using sqlSuggest = New MySqlCommand("SELECT DISTINCT(Norm) FROM tbl_werkstoffe", con)
+                Using suggestions As MySqlDataReader = sqlSuggest.ExecuteReader()
+                    While suggestions.Read()
+                        With TXT_Norm
+                            .AutoCompleteMode = AutoCompleteMode.Suggest
+                            .AutoCompleteCustomSource.Add(suggestions(0))
+                            .AutoCompleteSource = AutoCompleteSource.CustomSource
+                        End With
+                    End While
+                    suggestions.Close()
+                End Using
             End Using
-        End Using
-        con.Close()
+        Finally
+            con.Close()
+        End Try
 
     End Sub
     Sub Suche_WerkstoffNr_Auto()
         ' Cleared first because this runs again each time the material type changes.
         TXT_Suche_Werk_Nr.AutoCompleteCustomSource.Clear() 'Zurücksetzen der Einträge
         con.Open()
-        ' @Typ holds a single letter without wildcards, so LIKE matches only rows whose Typ is
-        ' that letter, e.g. "M" for metals; an empty TXT_Typ matches only rows with an empty Typ.
-        Using sqlSuggest = New MySqlCommand("SELECT DISTINCT(Werkstoff_Nr) FROM tbl_werkstoffe WHERE Typ LIKE @Typ", con)
-            sqlSuggest.Parameters.AddWithValue("@Typ", TXT_Typ.Text)
-            Using suggestions As MySqlDataReader = sqlSuggest.ExecuteReader()
-                While suggestions.Read()
-                    With TXT_Suche_Werk_Nr
-                        .AutoCompleteMode = AutoCompleteMode.Suggest
-                        .AutoCompleteCustomSource.Add(suggestions(0))
-                        .AutoCompleteSource = AutoCompleteSource.CustomSource
-                    End With
-                End While
-                suggestions.Close()
+        Try
+            ' @Typ holds a single letter without wildcards, so LIKE matches only rows whose Typ
+            ' is that letter, e.g. "M" for metals; an empty TXT_Typ matches only rows with an
+            ' empty Typ.
+            Using sqlSuggest = New MySqlCommand("SELECT DISTINCT(Werkstoff_Nr) FROM tbl_werkstoffe WHERE Typ LIKE @Typ", con)
+                sqlSuggest.Parameters.AddWithValue("@Typ", TXT_Typ.Text)
+                Using suggestions As MySqlDataReader = sqlSuggest.ExecuteReader()
+                    While suggestions.Read()
+                        With TXT_Suche_Werk_Nr
+                            .AutoCompleteMode = AutoCompleteMode.Suggest
+                            .AutoCompleteCustomSource.Add(suggestions(0))
+                            .AutoCompleteSource = AutoCompleteSource.CustomSource
+                        End With
+                    End While
+                    suggestions.Close()
+                End Using
             End Using
-        End Using
-        con.Close()
+        Finally
+            con.Close()
+        End Try
     End Sub
 
     Sub Suche_Werkstoff_Auto()
         TXT_Suche_Werkstoff.AutoCompleteCustomSource.Clear() 'Zurücksetzen der Einträge
         con.Open()
-        Using sqlSuggest = New MySqlCommand("SELECT DISTINCT(Werkstoff) FROM tbl_werkstoffe WHERE Typ LIKE @Typ", con)
-            sqlSuggest.Parameters.AddWithValue("@Typ", TXT_Typ.Text)
-            Using suggestions As MySqlDataReader = sqlSuggest.ExecuteReader()
-                While suggestions.Read()
-                    With TXT_Suche_Werkstoff
-                        .AutoCompleteMode = AutoCompleteMode.Suggest
-                        .AutoCompleteCustomSource.Add(suggestions(0))
-                        .AutoCompleteSource = AutoCompleteSource.CustomSource
-                    End With
-                End While
-                suggestions.Close()
+        Try
+            Using sqlSuggest = New MySqlCommand("SELECT DISTINCT(Werkstoff) FROM tbl_werkstoffe WHERE Typ LIKE @Typ", con)
+                sqlSuggest.Parameters.AddWithValue("@Typ", TXT_Typ.Text)
+                Using suggestions As MySqlDataReader = sqlSuggest.ExecuteReader()
+                    While suggestions.Read()
+                        With TXT_Suche_Werkstoff
+                            .AutoCompleteMode = AutoCompleteMode.Suggest
+                            .AutoCompleteCustomSource.Add(suggestions(0))
+                            .AutoCompleteSource = AutoCompleteSource.CustomSource
+                        End With
+                    End While
+                    suggestions.Close()
+                End Using
             End Using
-        End Using
-        con.Close()
+        Finally
+            con.Close()
+        End Try
     End Sub
 
     Sub Normen_Auto()
         con.Open()
-        ' Each standard prefix fills its own search box; Norm_KZ must match exactly, so "DIN EN"
-        ' rows do not appear in the plain DIN list.
-        Using sqlSuggest = New MySqlCommand("Select DISTINCT(Norm) From tbl_normen WHERE Norm_KZ = 'DIN'", con)
-            Using suggestions As MySqlDataReader = sqlSuggest.ExecuteReader()
-                While suggestions.Read()
-                    With TXT_Suche_Norm
-                        .AutoCompleteMode = AutoCompleteMode.Suggest
-                        .AutoCompleteCustomSource.Add(suggestions(0))
-                        .AutoCompleteSource = AutoCompleteSource.CustomSource
-                    End With
-                End While
-                suggestions.Close()
+        Try
+            ' Each standard prefix fills its own search box; Norm_KZ must match exactly, so "DIN EN"
+            ' rows do not appear in the plain DIN list.
+            Using sqlSuggest = New MySqlCommand("Select DISTINCT(Norm) From tbl_normen WHERE Norm_KZ = 'DIN'", con)
+                Using suggestions As MySqlDataReader = sqlSuggest.ExecuteReader()
+                    While suggestions.Read()
+                        With TXT_Suche_Norm
+                            .AutoCompleteMode = AutoCompleteMode.Suggest
+                            .AutoCompleteCustomSource.Add(suggestions(0))
+                            .AutoCompleteSource = AutoCompleteSource.CustomSource
+                        End With
+                    End While
+                    suggestions.Close()
+                End Using
             End Using
-        End Using
-        con.Close()
+        Finally
+            con.Close()
+        End Try
     End Sub
     Sub Normen_EN_Auto()
         con.Open()
-        Using sqlSuggest = New MySqlCommand("Select DISTINCT(Norm) From tbl_normen WHERE Norm_KZ = 'DIN EN'", con)
-            Using suggestions As MySqlDataReader = sqlSuggest.ExecuteReader()
-                While suggestions.Read()
-                    With TXT_Suche_Norm_EN
-                        .AutoCompleteMode = AutoCompleteMode.Suggest
-                        .AutoCompleteCustomSource.Add(suggestions(0))
-                        .AutoCompleteSource = AutoCompleteSource.CustomSource
-                    End With
-                End While
-                suggestions.Close()
+        Try
+            Using sqlSuggest = New MySqlCommand("Select DISTINCT(Norm) From tbl_normen WHERE Norm_KZ = 'DIN EN'", con)
+                Using suggestions As MySqlDataReader = sqlSuggest.ExecuteReader()
+                    While suggestions.Read()
+                        With TXT_Suche_Norm_EN
+                            .AutoCompleteMode = AutoCompleteMode.Suggest
+                            .AutoCompleteCustomSource.Add(suggestions(0))
+                            .AutoCompleteSource = AutoCompleteSource.CustomSource
+                        End With
+                    End While
+                    suggestions.Close()
+                End Using
             End Using
-        End Using
-        con.Close()
+        Finally
+            con.Close()
+        End Try
     End Sub
 
     Sub Normen_ISO_Auto()
         con.Open()
-        Using sqlSuggest = New MySqlCommand("Select DISTINCT(Norm) From tbl_normen WHERE Norm_KZ = 'DIN EN ISO'", con)
-            Using suggestions As MySqlDataReader = sqlSuggest.ExecuteReader()
-                While suggestions.Read()
-                    With TXT_Suche_Norm_ISO
-                        .AutoCompleteMode = AutoCompleteMode.Suggest
-                        .AutoCompleteCustomSource.Add(suggestions(0))
-                        .AutoCompleteSource = AutoCompleteSource.CustomSource
-                    End With
-                End While
-                suggestions.Close()
+        Try
+            Using sqlSuggest = New MySqlCommand("Select DISTINCT(Norm) From tbl_normen WHERE Norm_KZ = 'DIN EN ISO'", con)
+                Using suggestions As MySqlDataReader = sqlSuggest.ExecuteReader()
+                    While suggestions.Read()
+                        With TXT_Suche_Norm_ISO
+                            .AutoCompleteMode = AutoCompleteMode.Suggest
+                            .AutoCompleteCustomSource.Add(suggestions(0))
+                            .AutoCompleteSource = AutoCompleteSource.CustomSource
+                        End With
+                    End While
+                    suggestions.Close()
+                End Using
             End Using
-        End Using
-        con.Close()
+        Finally
+            con.Close()
+        End Try
     End Sub
 
     Sub Thema_Auto()
         con.Open()
-        Using sqlSuggest = New MySqlCommand("SELECT DISTINCT(Thema) FROM tbl_normen", con)
-            Using suggestions As MySqlDataReader = sqlSuggest.ExecuteReader()
-                While suggestions.Read()
-                    With TXT_Thema
-                        .AutoCompleteMode = AutoCompleteMode.Suggest
-                        .AutoCompleteCustomSource.Add(suggestions(0))
-                        .AutoCompleteSource = AutoCompleteSource.CustomSource
-                    End With
-                End While
-                suggestions.Close()
+        Try
+            Using sqlSuggest = New MySqlCommand("SELECT DISTINCT(Thema) FROM tbl_normen", con)
+                Using suggestions As MySqlDataReader = sqlSuggest.ExecuteReader()
+                    While suggestions.Read()
+                        With TXT_Thema
+                            .AutoCompleteMode = AutoCompleteMode.Suggest
+                            .AutoCompleteCustomSource.Add(suggestions(0))
+                            .AutoCompleteSource = AutoCompleteSource.CustomSource
+                        End With
+                    End While
+                    suggestions.Close()
+                End Using
             End Using
-        End Using
-        con.Close()
+        Finally
+            con.Close()
+        End Try
     End Sub
 
     Sub Status_Auto()
         con.Open()
-        Using sqlSuggest = New MySqlCommand("SELECT DISTINCT(Status) FROM tbl_normen", con)
-            Using suggestions As MySqlDataReader = sqlSuggest.ExecuteReader()
-                While suggestions.Read()
-                    With TXT_Status
-                        .AutoCompleteMode = AutoCompleteMode.Suggest
-                        .AutoCompleteCustomSource.Add(suggestions(0))
-                        .AutoCompleteSource = AutoCompleteSource.CustomSource
-                    End With
-                End While
-                suggestions.Close()
+        Try
+            Using sqlSuggest = New MySqlCommand("SELECT DISTINCT(Status) FROM tbl_normen", con)
+                Using suggestions As MySqlDataReader = sqlSuggest.ExecuteReader()
+                    While suggestions.Read()
+                        With TXT_Status
+                            .AutoCompleteMode = AutoCompleteMode.Suggest
+                            .AutoCompleteCustomSource.Add(suggestions(0))
+                            .AutoCompleteSource = AutoCompleteSource.CustomSource
+                        End With
+                    End While
+                    suggestions.Close()
+                End Using
             End Using
-        End Using
-        con.Close()
+        Finally
+            con.Close()
+        End Try
     End Sub
 
     Sub Englisch_Auto()
         con.Open()
-        Using sqlSuggest = New MySqlCommand("SELECT DISTINCT(Englisch) FROM tbl_vokabeln", con)
-            Using suggestions As MySqlDataReader = sqlSuggest.ExecuteReader()
-                While suggestions.Read()
-                    With TXT_Suche_Englisch
-                        .AutoCompleteMode = AutoCompleteMode.Suggest
-                        .AutoCompleteCustomSource.Add(suggestions(0))
-                        .AutoCompleteSource = AutoCompleteSource.CustomSource
-                    End With
-                End While
-                suggestions.Close()
+        Try
+            Using sqlSuggest = New MySqlCommand("SELECT DISTINCT(Englisch) FROM tbl_vokabeln", con)
+                Using suggestions As MySqlDataReader = sqlSuggest.ExecuteReader()
+                    While suggestions.Read()
+                        With TXT_Suche_Englisch
+                            .AutoCompleteMode = AutoCompleteMode.Suggest
+                            .AutoCompleteCustomSource.Add(suggestions(0))
+                            .AutoCompleteSource = AutoCompleteSource.CustomSource
+                        End With
+                    End While
+                    suggestions.Close()
+                End Using
             End Using
-        End Using
-        con.Close()
+        Finally
+            con.Close()
+        End Try
     End Sub
 
     Sub Deutsch_Auto()
         con.Open()
-        Using sqlSuggest = New MySqlCommand("SELECT DISTINCT(Deutsch) FROM tbl_vokabeln", con)
-            Using suggestions As MySqlDataReader = sqlSuggest.ExecuteReader()
-                While suggestions.Read()
-                    With TXT_Suche_Deutsch
-                        .AutoCompleteMode = AutoCompleteMode.Suggest
-                        .AutoCompleteCustomSource.Add(suggestions(0))
-                        .AutoCompleteSource = AutoCompleteSource.CustomSource
-                    End With
-                End While
-                suggestions.Close()
+        Try
+            Using sqlSuggest = New MySqlCommand("SELECT DISTINCT(Deutsch) FROM tbl_vokabeln", con)
+                Using suggestions As MySqlDataReader = sqlSuggest.ExecuteReader()
+                    While suggestions.Read()
+                        With TXT_Suche_Deutsch
+                            .AutoCompleteMode = AutoCompleteMode.Suggest
+                            .AutoCompleteCustomSource.Add(suggestions(0))
+                            .AutoCompleteSource = AutoCompleteSource.CustomSource
+                        End With
+                    End While
+                    suggestions.Close()
+                End Using
             End Using
-        End Using
-        con.Close()
+        Finally
+            con.Close()
+        End Try
     End Sub
 
     Sub Verben_Auto()
         con.Open()
-        Using sqlSuggest = New MySqlCommand("SELECT DISTINCT(Verb1) FROM tbl_irregular_verbs", con)
-            Using suggestions As MySqlDataReader = sqlSuggest.ExecuteReader()
-                While suggestions.Read()
-                    With TXT_Verben
-                        .AutoCompleteMode = AutoCompleteMode.Suggest
-                        .AutoCompleteCustomSource.Add(suggestions(0))
-                        .AutoCompleteSource = AutoCompleteSource.CustomSource
-                    End With
-                End While
-                suggestions.Close()
+        Try
+            Using sqlSuggest = New MySqlCommand("SELECT DISTINCT(Verb1) FROM tbl_irregular_verbs", con)
+                Using suggestions As MySqlDataReader = sqlSuggest.ExecuteReader()
+                    While suggestions.Read()
+                        With TXT_Verben
+                            .AutoCompleteMode = AutoCompleteMode.Suggest
+                            .AutoCompleteCustomSource.Add(suggestions(0))
+                            .AutoCompleteSource = AutoCompleteSource.CustomSource
+                        End With
+                    End While
+                    suggestions.Close()
+                End Using
             End Using
-        End Using
-        con.Close()
+        Finally
+            con.Close()
+        End Try
     End Sub
 
 
@@ -564,9 +610,9 @@ Partial Public Class FRM_Hauptmenü
 
     Private Sub TXT_Suche_Werkstoff_TextChanged(sender As Object, e As EventArgs) Handles TXT_Suche_Werkstoff.TextChanged
 
-        ' Setting Text to an unchanged empty value raises no TextChanged, so the two search boxes
-        ' only trigger each other when the other one still holds text.
-        TXT_Suche_Werk_Nr.Text = "" 'Suchbegiffe löschen
+        ' Only a search box that holds text clears the other one, so the other one's handler,
+        ' finding its own box empty, leaves the text typed here in place.
+        If TXT_Suche_Werkstoff.Text <> "" Then TXT_Suche_Werk_Nr.Text = "" 'Suchbegiffe löschen
         Try
             con.Open()
             ' This runs on every keystroke and matches only the whole name; partial text finds no
@@ -628,7 +674,7 @@ Partial Public Class FRM_Hauptmenü
 
     Private Sub TXT_Suche_Werk_Nr_TextChanged(sender As Object, e As EventArgs) Handles TXT_Suche_Werk_Nr.TextChanged
 
-        TXT_Suche_Werkstoff.Text = "" 'Suchbegiffe löschen
+        If TXT_Suche_Werk_Nr.Text <> "" Then TXT_Suche_Werkstoff.Text = "" 'Suchbegiffe löschen
 
         Try
             con.Open()

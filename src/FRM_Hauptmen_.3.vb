@@ -446,7 +446,9 @@ Partial Public Class FRM_Hauptmenü
                     BTM_Normen_Change.Enabled = True
 
                 Catch ex2 As Exception
-
+                    MessageBox.Show(ex2.Message)
+                Finally
+                    conNorm.Close()
                 End Try
 
                 Try
@@ -547,7 +549,9 @@ Partial Public Class FRM_Hauptmenü
                     BTM_Normen_Change.Enabled = True
 
                 Catch ex2 As Exception
-
+                    MessageBox.Show(ex2.Message)
+                Finally
+                    conNorm.Close()
                 End Try
 
                 Try
@@ -644,7 +648,9 @@ Partial Public Class FRM_Hauptmenü
                     BTM_Normen_Change.Enabled = True
 
                 Catch ex2 As Exception
-
+                    MessageBox.Show(ex2.Message)
+                Finally
+                    conNorm.Close()
                 End Try
 
                 Try
@@ -725,8 +731,8 @@ Partial Public Class FRM_Hauptmenü
     End Sub
 
     ''' <summary>
-    ''' Reloads the row for the selected edition. The number comes from TXT_Suche_Norm and the
-    ''' edition from the combo text. PDF() runs even when no row matched. In that case the path is
+    ''' Reloads the row for the selected edition. The number comes from the search box of the
+    ''' checked prefix and the edition from the combo text. PDF() runs even when no row matched. In that case the path is
     ''' empty, request creation throws, and PDF reports it in a message box.
     ''' </summary>
     Private Sub CBO_Ausgabe_SelectedIndexChanged(sender As Object, e As EventArgs) Handles CBO_Ausgabe.SelectedIndexChanged
@@ -744,7 +750,7 @@ Partial Public Class FRM_Hauptmenü
 
             SQL = "SELECT * FROM db_konstruktion.tbl_normen WHERE Norm = @Norm AND Ausgabe = @Ausgabe"
             myCmd = New MySqlCommand(SQL, con)
-            myCmd.Parameters.AddWithValue("@Norm", TXT_Suche_Norm.Text)
+            myCmd.Parameters.AddWithValue("@Norm", If(RB_EN.Checked, TXT_Suche_Norm_EN.Text, If(RB_ISO.Checked, TXT_Suche_Norm_ISO.Text, TXT_Suche_Norm.Text)))
             myCmd.Parameters.AddWithValue("@Ausgabe", CBO_Ausgabe.Text)
             LESEN3 = myCmd.ExecuteReader()
 
@@ -779,7 +785,10 @@ Partial Public Class FRM_Hauptmenü
             BTM_Normen_Change.Enabled = True
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
+            Exit Sub
+        Finally
+            con.Close()
         End Try
 
         PDF()

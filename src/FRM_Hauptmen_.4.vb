@@ -32,7 +32,7 @@ Partial Public Class FRM_Hauptmenü
                 'Befehl ausführen
                 myCmd = New MySqlCommand(SQL, con)
                 myCmd.Parameters.AddWithValue("@Norm_KZ", TXT_Norm_KZ.Text)
-                myCmd.Parameters.AddWithValue("@Norm", TXT_Suche_Norm.Text)
+                myCmd.Parameters.AddWithValue("@Norm", If(RB_EN.Checked, TXT_Suche_Norm_EN.Text, If(RB_ISO.Checked, TXT_Suche_Norm_ISO.Text, TXT_Suche_Norm.Text)))
                 myCmd.Parameters.AddWithValue("@Thema", TXT_Thema.Text)
                 myCmd.Parameters.AddWithValue("@Ausgabe", TXT_Ausgabe.Text)
                 myCmd.Parameters.AddWithValue("@Status", TXT_Status.Text)
@@ -88,7 +88,7 @@ Partial Public Class FRM_Hauptmenü
                 'Befehl ausführen
                 myCmd = New MySqlCommand(SQL, con)
                 myCmd.Parameters.AddWithValue("@Norm_KZ", TXT_Norm_KZ.Text)
-                myCmd.Parameters.AddWithValue("@Norm", TXT_Suche_Norm.Text)
+                myCmd.Parameters.AddWithValue("@Norm", If(RB_EN.Checked, TXT_Suche_Norm_EN.Text, If(RB_ISO.Checked, TXT_Suche_Norm_ISO.Text, TXT_Suche_Norm.Text)))
                 myCmd.Parameters.AddWithValue("@Thema", TXT_Thema.Text)
                 myCmd.Parameters.AddWithValue("@Ausgabe", TXT_Ausgabe.Text)
                 myCmd.Parameters.AddWithValue("@Status", TXT_Status.Text)
@@ -233,7 +233,7 @@ Partial Public Class FRM_Hauptmenü
             'Befehl ausführen
             myCmd = New MySqlCommand(SQL, con)
             myCmd.Parameters.AddWithValue("@Norm_KZ", TXT_Norm_KZ.Text)
-            myCmd.Parameters.AddWithValue("@Norm", TXT_Suche_Norm.Text)
+            myCmd.Parameters.AddWithValue("@Norm", If(RB_EN.Checked, TXT_Suche_Norm_EN.Text, If(RB_ISO.Checked, TXT_Suche_Norm_ISO.Text, TXT_Suche_Norm.Text)))
             myCmd.Parameters.AddWithValue("@Thema", TXT_Thema.Text)
             myCmd.Parameters.AddWithValue("@Ausgabe", TXT_Ausgabe.Text)
             myCmd.Parameters.AddWithValue("@Status", TXT_Status.Text)

@@ -88,7 +88,8 @@ Partial Public Class FRM_Hauptmenü
     End Sub
 
     Private Sub Englisch_TextChanged(sender As Object, e As EventArgs) Handles TXT_Suche_Englisch.TextChanged
-        TXT_Suche_Deutsch.Text = ""
+        ' Only a search box that holds text clears the other one and its result.
+        If TXT_Suche_Englisch.Text <> "" Then TXT_Suche_Deutsch.Text = ""
         TXT_Englisch.Text = ""
 
         Try
@@ -113,7 +114,7 @@ Partial Public Class FRM_Hauptmenü
         End Try
     End Sub
     Private Sub Deutsch_TextChanged(sender As Object, e As EventArgs) Handles TXT_Suche_Deutsch.TextChanged
-        TXT_Suche_Englisch.Text = ""
+        If TXT_Suche_Deutsch.Text <> "" Then TXT_Suche_Englisch.Text = ""
         TXT_Deutsch.Text = ""
 
         Try

@@ -63,23 +63,26 @@ Public Class FRM_Motoren
     ''' </summary>
     Public Sub Begriff_Auto()
         Me.con.Open()
-        Using cmd As MySqlCommand = New MySqlCommand("SELECT DISTINCT(Begriff) FROM tbl_begriffe_motor", con)
+        Try
+            Using cmd As MySqlCommand = New MySqlCommand("SELECT DISTINCT(Begriff) FROM tbl_begriffe_motor", con)
 
-            Using reader As MySqlDataReader = cmd.ExecuteReader()
+                Using reader As MySqlDataReader = cmd.ExecuteReader()
 
-                While (reader.Read())
+                    While (reader.Read())
 
-                    With Me.TXT_Begriff
-                        .AutoCompleteMode = AutoCompleteMode.Suggest
-                        .AutoCompleteCustomSource.Add(CType(reader(0), String))
-                        .AutoCompleteSource = AutoCompleteSource.CustomSource
-                    End With
-                End While
+                        With Me.TXT_Begriff
+                            .AutoCompleteMode = AutoCompleteMode.Suggest
+                            .AutoCompleteCustomSource.Add(CType(reader(0), String))
+                            .AutoCompleteSource = AutoCompleteSource.CustomSource
+                        End With
+                    End While
 
-                reader.Close()
+                    reader.Close()
+                End Using
             End Using
-        End Using
-        Me.con.Close()
+        Finally
+            Me.con.Close()
+        End Try
     End Sub
 
     Private Sub Deaktivieren()

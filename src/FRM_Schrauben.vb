@@ -299,7 +299,7 @@ Public Class FRM_Schrauben
         BTM_anlegen.Enabled = False
         PB_Senkung.Image = Nothing
         Aktivieren()
-        ' The pick lists are filled anew, so a panel opened again after Cancel lists each entry once.
+        ' The pick lists are filled anew, so a panel opened again lists each entry once.
         CBO_Schraube.Items.Clear()
         CBO_GewindeNeu.Items.Clear()
         CBO_LängeNeu.Items.Clear()

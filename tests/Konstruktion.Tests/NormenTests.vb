@@ -37,6 +37,15 @@ Public Class NormenTests
                 Ctl(f, "TXT_Suche_Norm_EN").Text = "10083-2"
                 Taste(Ctl(f, "TXT_Suche_Norm_EN"), Keys.Enter)
                 Assert.Equal("Vergütungsstähle - Unlegierte Stähle", Ctl(f, "TXT_Thema").Text)
+                ' An edition picked after an EN search is one of the EN number.
+                Dim norm = Neu("1")
+                Wert("INSERT INTO tbl_normen (Norm_KZ, Norm, Ausgabe, Status, Pfad) VALUES ('DIN EN', @p0, '2000-01', 'ersetzt', @p1), ('DIN EN', @p0, '2010-01', 'gültig', @p1)",
+                     norm, "ftp://files.example/normen/KeineVorschau.pdf")
+                Ctl(f, "TXT_Suche_Norm_EN").Text = norm
+                Taste(Ctl(f, "TXT_Suche_Norm_EN"), Keys.Enter)
+                Assert.Equal("gültig", Ctl(f, "TXT_Status").Text)
+                Ctl(f, "CBO_Ausgabe").SelectedItem = "2000-01"
+                Assert.Equal("ersetzt", Ctl(f, "TXT_Status").Text)
                 Ctl(f, "RB_ISO").Checked = True
                 Ctl(f, "TXT_Suche_Norm_ISO").Text = "4762"
                 Taste(Ctl(f, "TXT_Suche_Norm_ISO"), Keys.Enter)
@@ -50,16 +59,16 @@ Public Class NormenTests
         Run(Sub()
                 Dim f = Reiter("TP_Normen")
                 Dim norm = Neu("9")
-                Wert("INSERT INTO tbl_normen SET Norm_KZ = 'DIN', Norm = @p0, Thema = 'Prüfnorm', Ausgabe = '2020-01', Pfad = 'ftp://files.example/normen/KeineVorschau.pdf'", norm)
-                Ctl(f, "RB_DIN").Checked = True
-                Ctl(f, "TXT_Suche_Norm").Text = norm
-                Taste(Ctl(f, "TXT_Suche_Norm"), Keys.Enter)
+                Wert("INSERT INTO tbl_normen SET Norm_KZ = 'DIN EN', Norm = @p0, Thema = 'Prüfnorm', Ausgabe = '2020-01', Pfad = 'ftp://files.example/normen/KeineVorschau.pdf'", norm)
+                Ctl(f, "RB_EN").Checked = True
+                Ctl(f, "TXT_Suche_Norm_EN").Text = norm
+                Taste(Ctl(f, "TXT_Suche_Norm_EN"), Keys.Enter)
                 Ctl(f, "BTM_Normen_Change").PerformClick()
                 Ctl(f, "TXT_Status").Text = "zurückgezogen"
                 Assert.Equal({"Daten wurden geändert!"}, Meldungen(Sub() Ctl(f, "BTM_Normen_Save1").PerformClick()))
                 Assert.Equal("zurückgezogen", Wert("SELECT Status FROM tbl_normen WHERE Norm = @p0", norm))
 
-                Taste(Ctl(f, "TXT_Suche_Norm"), Keys.Enter)
+                Taste(Ctl(f, "TXT_Suche_Norm_EN"), Keys.Enter)
                 Ctl(f, "BTM_Normen_Change").PerformClick()
                 Dim pdf = PdfDatei()
                 Ctl(f, "TXT_PDF_Pfad").Text = pdf

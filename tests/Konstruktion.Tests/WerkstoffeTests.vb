@@ -4,7 +4,7 @@ Public Class WerkstoffeTests
     Public Sub NachNummerOderNameSuchenNachTypFilternUndMitRücktasteLeeren()
         Run(Sub()
                 Dim f = Reiter("TP_Werkstoffe")
-                ' Each search box clears the other, so a user empties the form with Backspace first.
+                ' Backspace empties the form that an earlier search left.
                 Taste(Ctl(f, "TXT_Suche_Werk_Nr"), Keys.Back)
                 Ctl(f, "TXT_Suche_Werk_Nr").Text = "1.0038"
                 Assert.Equal("S235JR", Ctl(f, "TXT_Werkstoff").Text)
@@ -15,6 +15,10 @@ Public Class WerkstoffeTests
                 Ctl(f, "TXT_Suche_Werkstoff").Text = "C45"
                 Assert.Equal("1.0503", Ctl(f, "TXT_WerkstoffNr").Text)
                 Assert.Equal("Vergütungsstahl", Ctl(f, "TXT_Gruppe").Text)
+                ' A number typed while the name search holds text replaces that search.
+                Ctl(f, "TXT_Suche_Werk_Nr").Text = "1.0038"
+                Assert.Equal("S235JR", Ctl(f, "TXT_Werkstoff").Text)
+                Assert.Equal("", Ctl(f, "TXT_Suche_Werkstoff").Text)
                 Taste(Ctl(f, "TXT_Suche_Werkstoff"), Keys.Back)
                 Assert.Equal("", Ctl(f, "TXT_Suche_Werkstoff").Text)
                 Assert.Equal("", Ctl(f, "TXT_WerkstoffNr").Text)
