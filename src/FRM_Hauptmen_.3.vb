@@ -183,12 +183,11 @@ Partial Public Class FRM_Hauptmenü
         End If
     End Sub
     ''' <summary>
-    ''' Unlocks editing when the entry matches a fixed code. The numeric literal is converted
-    ''' implicitly to its decimal digits, so the entry must match those digits exactly, with no
-    ''' spaces.
+    ''' Unlocks editing when the entry matches the code of the setting Werkstoffcode exactly, with
+    ''' no spaces.
     ''' </summary>
     Private Sub PW()
-        Dim Passwort As String = 15963
+        Dim Passwort As String = ConfigurationManager.AppSettings("Werkstoffcode")
         If TXT_Passwort.Text = Passwort Then
             Aktivieren()
             ' The search boxes become read-only while a record is being edited.
@@ -706,7 +705,7 @@ Partial Public Class FRM_Hauptmenü
 
         Try
             Dim request As FtpWebRequest = CType(WebRequest.Create(PATH), FtpWebRequest)
-            request.Credentials = New NetworkCredential("FTP_USER", "FTP_PASSWORD")
+            request.Credentials = New NetworkCredential(ConfigurationManager.AppSettings("FtpBenutzer"), ConfigurationManager.AppSettings("FtpPasswort"))
             request.Method = WebRequestMethods.Ftp.DownloadFile
             Dim responseStream As Stream = request.GetResponse.GetResponseStream
             ' Every lookup writes to this one fixed file. File.Create truncates an existing file,

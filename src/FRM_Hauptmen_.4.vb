@@ -289,7 +289,7 @@ Partial Public Class FRM_Hauptmenü
         Dim aFile As FileInfo = Nothing
         Dim aUri As Uri = Nothing
 
-        Dim aCredental As System.Net.NetworkCredential = New System.Net.NetworkCredential("FTP_USER", "FTP_PASSWORD")
+        Dim aCredental As System.Net.NetworkCredential = New System.Net.NetworkCredential(ConfigurationManager.AppSettings("FtpBenutzer"), ConfigurationManager.AppSettings("FtpPasswort"))
 
         aFile = New FileInfo(TXT_PDF_Pfad.Text)
         aUri = New Uri("ftp://files.example/normen/" & aFile.Name)
@@ -445,7 +445,7 @@ Partial Public Class FRM_Hauptmenü
 
             con.Close()
 
-            If TXT_ID_Login.Text = "" Or TXT_Passwort_Admin.Text = "" Then
+            If TXT_ID_Login.Text = "" Or TXT_Passwort_Admin.Text <> ConfigurationManager.AppSettings("Adminpasswort") Then
 
                 BTM_Change_Admin.Enabled = False
                 BTM_Delete_Admin.Enabled = False
@@ -474,7 +474,7 @@ Partial Public Class FRM_Hauptmenü
 
     Private Sub PW2()
 
-        Dim Passwort As String = "ADMIN_PASSWORD"
+        Dim Passwort As String = ConfigurationManager.AppSettings("Adminpasswort")
 
         If TXT_Passwort_Admin.Text = Passwort Then
 
@@ -519,7 +519,7 @@ Partial Public Class FRM_Hauptmenü
 
         End If
 
-        If TXT_ID_Login.Text = "" Then
+        If TXT_ID_Login.Text = "" Or TXT_Passwort_Admin.Text <> Passwort Then
 
             BTM_Change_Admin.Enabled = False
             BTM_Delete_Admin.Enabled = False
@@ -696,7 +696,7 @@ Partial Public Class FRM_Hauptmenü
     Private Sub RB_Suchen_Admin_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) _
     Handles RB_Suchen_Admin.CheckedChanged
 
-        If TXT_ID_Login.Text = "" Or TXT_Passwort_Admin.Text = "" Then
+        If TXT_ID_Login.Text = "" Or TXT_Passwort_Admin.Text <> ConfigurationManager.AppSettings("Adminpasswort") Then
 
             BTM_Change_Admin.Enabled = False
             BTM_Delete_Admin.Enabled = False

@@ -57,6 +57,17 @@ Public Class EnglischAdminTests
                 Assert.Equal({"Zugriff verweigert!"}, Meldungen(Sub() Taste(Ctl(f, "TXT_Passwort_Admin"), Keys.Enter)))
                 Assert.False(Ctl(f, "TXT_User").Visible)
                 Assert.False(Ctl(f, "RB_Anlegen").Enabled)
+                ' Neither a user picked with a wrong password nor a wrong password entered while a
+                ' user is shown unlocks changing and deleting.
+                Ctl(f, "CBO_User").SelectedIndex = -1
+                Ctl(f, "CBO_User").SelectedItem = "admin"
+                Assert.False(Ctl(f, "BTM_Delete_Admin").Enabled)
+                Freischalten(f, "ADMIN_PASSWORD")
+                Assert.True(Ctl(f, "BTM_Delete_Admin").Enabled)
+                Ctl(f, "TXT_Passwort_Admin").Text = "falsch"
+                Assert.Equal({"Zugriff verweigert!"}, Meldungen(Sub() Taste(Ctl(f, "TXT_Passwort_Admin"), Keys.Enter)))
+                Assert.False(Ctl(f, "BTM_Change_Admin").Enabled)
+                Assert.False(Ctl(f, "BTM_Delete_Admin").Enabled)
 
                 Freischalten(f, "ADMIN_PASSWORD")
                 Ctl(f, "RB_Anlegen").Checked = True
@@ -77,6 +88,7 @@ Public Class EnglischAdminTests
                 Freischalten(f, "ADMIN_PASSWORD")
                 Assert.True(Ctl(f, "TXT_User").Visible)
                 Ctl(f, "RB_Suchen_Admin").Checked = True
+                Ctl(f, "CBO_User").SelectedIndex = -1
                 Ctl(f, "CBO_User").SelectedItem = "admin"
                 Assert.Equal("admin", Ctl(f, "TXT_PW").Text)
                 Assert.Equal("Musterfirma", Ctl(f, "TXT_Firma").Text)
