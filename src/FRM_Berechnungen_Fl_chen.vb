@@ -41,10 +41,10 @@ Public Class FRM_Berechnungen_Flächen
 
     Private Sub TB_SeiteA_TextChanged(sender As Object, e As EventArgs) Handles TB_SeiteA.TextChanged
         Try
-            Sa = Convert.ToDecimal(TB_SeiteA.Text)
+            Sa = Convert.ToDecimal(Replace(TB_SeiteA.Text, ".", ","))
         Catch ex As Exception
             ' Empty or unparseable text counts as 0, so the area shows 0 instead of raising an
-            ' error.
+            ' error. The point, the only decimal mark the keys let through, counts as comma.
             Sa = 0
         End Try
         ' Variablen zuweisen
@@ -53,7 +53,7 @@ Public Class FRM_Berechnungen_Flächen
 
     Private Sub TB_SeiteB_TextChanged(sender As Object, e As EventArgs) Handles TB_SeiteB.TextChanged
         Try
-            Sb = Convert.ToDecimal(TB_SeiteB.Text)
+            Sb = Convert.ToDecimal(Replace(TB_SeiteB.Text, ".", ","))
         Catch ex As Exception
             Sb = 0
         End Try

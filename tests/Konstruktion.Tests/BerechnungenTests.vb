@@ -167,6 +167,8 @@ Public Class BerechnungenTests
                 Ctl(f, "TB_SeiteA").Text = "20"
                 Ctl(f, "TB_SeiteB").Text = "30"
                 Assert.Equal("600,00 mm²", Ctl(f, "BT_Ergebnis").Text)
+                Ctl(f, "TB_SeiteA").Text = "2.5"
+                Assert.Equal("75,00 mm²", Ctl(f, "BT_Ergebnis").Text)
                 Ctl(f, "CBO_WerkstoffDB").SelectedItem = "Aluminium"
                 Assert.Equal("2,70", Ctl(f, "TXT_DichteDB").Text)
                 f.Close()
