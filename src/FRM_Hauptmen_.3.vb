@@ -731,8 +731,9 @@ Partial Public Class FRM_Hauptmenü
 
     ''' <summary>
     ''' Reloads the row for the selected edition. The number comes from the search box of the
-    ''' checked prefix and the edition from the combo text. PDF() runs even when no row matched. In that case the path is
-    ''' empty, request creation throws, and PDF reports it in a message box.
+    ''' checked prefix and the edition from the combo text. PDF() runs even when no row matched. In
+    ''' that case the path is empty, request creation throws, and PDF reports it in a message box.
+    ''' A failed query is reported instead and loads no PDF.
     ''' </summary>
     Private Sub CBO_Ausgabe_SelectedIndexChanged(sender As Object, e As EventArgs) Handles CBO_Ausgabe.SelectedIndexChanged
 
