@@ -98,7 +98,7 @@ Public Class FRM_Berechnungen_Flächen
         FRM_NeuDichte.Show()
     End Sub
 
-    Private Sub CB_WerkstoffDB_SelectedIndexChanged(sender As Object, e As EventArgs) Handles CBO_WerkstoffDB.SelectedIndexChanged
+    Private Sub CBO_WerkstoffDB_SelectedIndexChanged(sender As Object, e As EventArgs) Handles CBO_WerkstoffDB.SelectedIndexChanged
         Try
             con.Open()
             SQL = "SELECT * FROM werkstoffdb.tbl_werkstoffe WHERE Werkstoff=@Werkstoff"   ' DB-Werte Einlesen 

@@ -16,7 +16,7 @@ Public Class FRM_Berechnungen_Gewichtskraft
     End Sub
 
 
-    Private Sub TB_Kraft_TextChanged(sender As Object, e As EventArgs)
+    Private Sub TXT_Kraft_TextChanged(sender As Object, e As EventArgs)
 
         ' Text to Decimal, Berechnung durchführen
         Try
@@ -30,7 +30,7 @@ Public Class FRM_Berechnungen_Gewichtskraft
 
     End Sub
 
-    Private Sub TB_Masse_TextChanged(sender As Object, e As EventArgs) Handles TXT_Masse.TextChanged
+    Private Sub TXT_Masse_TextChanged(sender As Object, e As EventArgs) Handles TXT_Masse.TextChanged
 
         ' Text to Decimal, Berechnung durchführen
         Try
@@ -47,7 +47,7 @@ Public Class FRM_Berechnungen_Gewichtskraft
     End Sub
 
 
-    Private Sub TB_Erdbeschleunigung_TextChanged(sender As Object, e As EventArgs) Handles TXT_Erdbeschleunigung.TextChanged
+    Private Sub TXT_Erdbeschleunigung_TextChanged(sender As Object, e As EventArgs) Handles TXT_Erdbeschleunigung.TextChanged
 
         ' Text to Decimal, Berechnung durchführen
         Try
@@ -64,7 +64,7 @@ Public Class FRM_Berechnungen_Gewichtskraft
 #End Region
 
     ' Erlaubt Eingabe nur von Zahlen, Punkt und Komma
-    Private Sub TB_Masse_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TXT_Masse.KeyPress
+    Private Sub TXT_Masse_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TXT_Masse.KeyPress
         ' Allows digits, backspace (8), space (32), point and comma. Pasted text bypasses this
         ' check.
         If (Not (Asc(e.KeyChar) >= 48 AndAlso Asc(e.KeyChar) <= 57 OrElse Asc(e.KeyChar) = 8 _

@@ -45,7 +45,7 @@ Public Class FRM_Berechnungen_Motor
         End If
     End Sub
     '-------------------------------------------Wirkungsgrad TextChanged-------------------------------------------
-    Private Sub TXT_Cos_Wirkungsgrad_TextChanged(sender As Object, e As EventArgs) Handles TXT_Phi_Wirkungsgrad.TextChanged
+    Private Sub TXT_Phi_Wirkungsgrad_TextChanged(sender As Object, e As EventArgs) Handles TXT_Phi_Wirkungsgrad.TextChanged
         If Me.TXT_P2_Wirkungsgrad.Text = "" Or Me.TXT_U_Wirkungsgrad.Text = "" Or Me.TXT_I_Wirkungsgrad.Text = "" Then
             Me.TXT_P1.Text = ""
         Else

@@ -23,8 +23,8 @@ Public Class FRM_Berechnungen_Reibung
             LESEN = myCmd.ExecuteReader()
 
             Do While LESEN.Read()
-                Dim Workstoffe As String = LESEN.GetString("Werkstoffe")
-                CBO_Werkstoffpaarung.Items.Add(Workstoffe)
+                Dim Werkstoffe As String = LESEN.GetString("Werkstoffe")
+                CBO_Werkstoffpaarung.Items.Add(Werkstoffe)
             Loop
 
             con.Close()
@@ -49,8 +49,8 @@ Public Class FRM_Berechnungen_Reibung
             LESEN = myCmd.ExecuteReader()
 
             Do While LESEN.Read()
-                Dim Workstoffe As String = LESEN.GetString("Werkstoffe")
-                CBO_Werkstoffpaarung.Items.Add(Workstoffe)
+                Dim Werkstoffe As String = LESEN.GetString("Werkstoffe")
+                CBO_Werkstoffpaarung.Items.Add(Werkstoffe)
             Loop
 
             con.Close()

@@ -61,7 +61,7 @@ Public Class FRM_Biegeumformen
     End Sub
 
     Private Sub Auswahl()
-        Dim RADIUS As String = CBO_Rm.Text
+        Dim Rm As String = CBO_Rm.Text
 
         Try
             con.Open()
@@ -73,7 +73,7 @@ Public Class FRM_Biegeumformen
             Do While LESEN.Read
                 ' The selected strength range text (e.g. "390-490") is used as the column name. If
                 ' several rows match, the last one wins.
-                Dim r As String = LESEN.GetString(RADIUS)
+                Dim r As String = LESEN.GetString(Rm)
                 TXT_r.Text = r
             Loop
             con.Close()

@@ -3,8 +3,6 @@ Imports MySql.Data.MySqlClient
 Partial Public Class FRM_Hauptmenü
     Inherits System.Windows.Forms.Form
 
-    'Wird vom Windows Form-Designer benötigt.
-
     ''' <summary>
     ''' Deletes the account whose ID_Login matches TXT_ID_Login, then resets the admin panel to
     ''' search mode and reloads the user list.
@@ -81,7 +79,7 @@ Partial Public Class FRM_Hauptmenü
         MessageBox.Show("Anwender wurde gelöscht!")
 
     End Sub
-    Private Sub Form1_Closing(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub FRM_Hauptmenü_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles Me.FormClosed
         ' Closing this window ends the whole application, so any other open form, such as the
         ' vocabulary form, closes with it.
         Application.Exit()

@@ -636,7 +636,7 @@ Partial Public Class FRM_Hauptmenü
                 Dim Re = LESEN.GetString("Re")
                 Dim Rm = LESEN.GetString("Rm")
                 Dim Bruchdehnung = LESEN.GetString("Bruchdehnung")
-                Dim E123 = LESEN.GetString("E_Modul")
+                Dim E_Modul = LESEN.GetString("E_Modul")
                 Dim Eigenschaften = LESEN.GetString("Eigenschaften")
                 Dim Verwendung = LESEN.GetString("Verwendung")
 
@@ -656,7 +656,7 @@ Partial Public Class FRM_Hauptmenü
                 TXT_Re.Text = Re
                 TXT_Rm.Text = Rm
                 TXT_A.Text = Bruchdehnung
-                TXT_E.Text = E123
+                TXT_E.Text = E_Modul
                 TXT_Eigenschaft.Text = Eigenschaften
                 TXT_Verwendung.Text = Verwendung
 
@@ -698,7 +698,7 @@ Partial Public Class FRM_Hauptmenü
                 Dim Re = LESEN.GetString("Re")
                 Dim Rm = LESEN.GetString("Rm")
                 Dim Bruchdehnung = LESEN.GetString("Bruchdehnung")
-                Dim E123 = LESEN.GetString("E_Modul")
+                Dim E_Modul = LESEN.GetString("E_Modul")
                 Dim Eigenschaften = LESEN.GetString("Eigenschaften")
                 Dim Verwendung = LESEN.GetString("Verwendung")
 
@@ -716,7 +716,7 @@ Partial Public Class FRM_Hauptmenü
                 TXT_Re.Text = Re
                 TXT_Rm.Text = Rm
                 TXT_A.Text = Bruchdehnung
-                TXT_E.Text = E123
+                TXT_E.Text = E_Modul
                 TXT_Eigenschaft.Text = Eigenschaften
                 TXT_Verwendung.Text = Verwendung
 

@@ -465,7 +465,7 @@ Partial Public Class FRM_Hauptmenü
 
     End Sub
 
-    Private Sub Textbox1_Keydown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles TXT_Passwort_Admin.KeyDown
+    Private Sub TXT_Passwort_Admin_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles TXT_Passwort_Admin.KeyDown
         If e.KeyCode = Keys.Enter Then
             PW2()
         End If

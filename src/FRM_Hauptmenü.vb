@@ -23,6 +23,7 @@ Partial Public Class FRM_Hauptmenü
     ''' </summary>
     Dim Response
 
+    'Wird vom Windows Form-Designer benötigt.
     Private components As IContainer
 
 End Class
