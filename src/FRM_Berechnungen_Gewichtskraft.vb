@@ -76,10 +76,10 @@ Public Class FRM_Berechnungen_Gewichtskraft
     Private Sub Berechnung_Gewichtskraft()
 
         ' Berechnen der Gewichtskraft aus Masse und Erdbeschleunigung
-        F = CDec(Format(m * g, "#,##0.00"))
+        F = Format(m * g, "#,##0.00")
 
         ' Übermitteln an zurückzuliefernden Wert
-        TXT_Kraft.Text = CStr(F)
+        TXT_Kraft.Text = F
 
     End Sub
 

@@ -1,11 +1,5 @@
-Imports System.Data
-Imports System.Data.OleDb
-Imports System.Data.Sql
-Imports MySql.Data
 Imports MySql.Data.MySqlClient
-Imports System.Security
 Imports System.Net
-Imports System.Text
 Imports System.IO
 
 Partial Public Class FRM_Hauptmenü

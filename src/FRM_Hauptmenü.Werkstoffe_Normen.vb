@@ -390,9 +390,6 @@ Partial Public Class FRM_Hauptmenü
 
             conNorm = New MySqlConnection("server=mysql.konstruktion.example;user id=DB_USER;password=DB_PASSWORD;database=db_konstruktion")
 
-            SQLNorm = "SELECT * FROM db_konstruktion.tbl_normen WHERE Norm = @Norm"
-            myCmdNorm = New MySqlCommand(SQLNorm, conNorm)
-
             ' Or evaluates both sides. The lookup runs when at least one cancel button is hidden,
             ' and is skipped only when both are visible.
             If BTM_Normen_Cancel1.Visible = False Or BTM_Normen_Cancel2.Visible = False Then
@@ -501,9 +498,6 @@ Partial Public Class FRM_Hauptmenü
             Dim SQLNorm As String
             conNorm = New MySqlConnection("server=mysql.konstruktion.example;user id=DB_USER;password=DB_PASSWORD;database=db_konstruktion")
 
-            SQLNorm = "SELECT * FROM db_konstruktion.tbl_normen WHERE Norm = @Norm"
-            myCmdNorm = New MySqlCommand(SQLNorm, conNorm)
-
             If BTM_Normen_Cancel1.Visible = False Or BTM_Normen_Cancel2.Visible = False Then
 
                 Try
@@ -600,9 +594,6 @@ Partial Public Class FRM_Hauptmenü
             Dim SQLNorm As String
             conNorm = New MySqlConnection("server=mysql.konstruktion.example;user id=DB_USER;password=DB_PASSWORD;database=db_konstruktion")
 
-            SQLNorm = "SELECT * FROM db_konstruktion.tbl_normen WHERE Norm = @Norm"
-            myCmdNorm = New MySqlCommand(SQLNorm, conNorm)
-
             If BTM_Normen_Cancel1.Visible = False Or BTM_Normen_Cancel2.Visible = False Then
 
                 Try
@@ -693,15 +684,7 @@ Partial Public Class FRM_Hauptmenü
     ''' </summary>
     Private Sub PDF()
 
-        Dim con As MySqlConnection
-        con = New MySqlConnection("server=mysql.konstruktion.example;user id=DB_USER;password=DB_PASSWORD;database=db_konstruktion")
-
         Dim PATH As String = TXT_PDF_Pfad.Text
-        Try
-            Dim FTP As FtpWebRequest = CType(WebRequest.Create(PATH), FtpWebRequest)
-        Catch ex As Exception
-
-        End Try
 
         Try
             Dim request As FtpWebRequest = CType(WebRequest.Create(PATH), FtpWebRequest)
@@ -718,14 +701,10 @@ Partial Public Class FRM_Hauptmenü
             responseStream.Close()
             WB1.Navigate("C:\Users\Public\Downloads\Norm.pdf")
 
-            con.Close()
             ' Full view is enabled only here, after a download that did not throw.
             BTM_Vollansicht.Enabled = True
         Catch ex As Exception
             MessageBox.Show(ex.Message)
-        Finally
-            con.Dispose()
-
         End Try
     End Sub
 
@@ -741,9 +720,6 @@ Partial Public Class FRM_Hauptmenü
         Dim myCmd As MySqlCommand
         Dim SQL As String
         con = New MySqlConnection("server=mysql.konstruktion.example;user id=DB_USER;password=DB_PASSWORD;database=db_konstruktion")
-
-        SQL = "SELECT * FROM db_konstruktion.tbl_normen WHERE Norm = @Norm AND Ausgabe = @Ausgabe"
-        myCmd = New MySqlCommand(SQL, con)
 
         Try
             con.Open()

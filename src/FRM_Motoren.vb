@@ -1,4 +1,3 @@
-Imports System.Data.OleDb
 Imports MySql.Data.MySqlClient
 ''' <summary>
 ''' Glossary screen. Terms come from tbl_begriffe_motor; the combo box lists them, and the text
@@ -72,7 +71,7 @@ Public Class FRM_Motoren
 
                         With Me.TXT_Begriff
                             .AutoCompleteMode = AutoCompleteMode.Suggest
-                            .AutoCompleteCustomSource.Add(CType(reader(0), String))
+                            .AutoCompleteCustomSource.Add(reader(0))
                             .AutoCompleteSource = AutoCompleteSource.CustomSource
                         End With
                     End While

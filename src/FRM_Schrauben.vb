@@ -194,8 +194,7 @@ Public Class FRM_Schrauben
         ' This is a prefix match on the cached table dt, not a new query, so a type whose name
         ' starts with the selected name is shown too.
         dv1.RowFilter = String.Format("Schraubenart LIKE '{0}%'", CBO_Schraubenart.Text)
-        Dim dv As DataView = dv1
-        DGV.DataSource = dv
+        DGV.DataSource = dv1
         Try
             con.Open()
             SQL = "SELECT DISTINCT Gewinde FROM db303800x3048251.tbl_schrauben WHERE ID_Schraubenart = @ID_Schraubenart"
@@ -252,8 +251,7 @@ Public Class FRM_Schrauben
         Dim dv1 As New DataView(dt)
         ' This narrows the same prefix filter to the chosen thread, and dt is not reloaded.
         dv1.RowFilter = String.Format("Schraubenart LIKE '{0}%' and Gewinde = '" & CBO_Gewinde.Text & "'", CBO_Schraubenart.Text)
-        Dim dv As DataView = dv1
-        DGV.DataSource = dv
+        DGV.DataSource = dv1
 
         ' Check Reihe + Werte für Senkungen und Durchgangsbohrungen auswählen
         Reihe_DB()
@@ -269,8 +267,7 @@ Public Class FRM_Schrauben
         ' This adds the length to the filter, and all three conditions act on rows in dt as loaded
         ' by NeuLaden.
         dv1.RowFilter = String.Format("Schraubenart LIKE '{0}%' and Gewinde = '" & CBO_Gewinde.Text & "' and Laenge = '" & CBO_Länge.Text & "'", CBO_Schraubenart.Text)
-        Dim dv As DataView = dv1
-        DGV.DataSource = dv
+        DGV.DataSource = dv1
     End Sub
 
 
