@@ -78,10 +78,10 @@ Public Class FRM_Berechnungen_Flächen
     Private Sub TB_SeiteA_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TB_SeiteB.KeyPress, TB_SeiteA.KeyPress
         Dim verwerfen As Boolean
         Select Case Asc(e.KeyChar)
-            Case Keys.Back, Keys.Space, 48 To 57
+            Case Keys.Back, Keys.Space, Asc("0") To Asc("9")
                 verwerfen = True
             Case Else
-                verwerfen = Asc(e.KeyChar) = 46
+                verwerfen = Asc(e.KeyChar) = Asc(".")
         End Select
         If Not verwerfen Then
             e.Handled = True

@@ -65,10 +65,9 @@ Public Class FRM_Berechnungen_Gewichtskraft
 
     ' Erlaubt Eingabe nur von Zahlen, Punkt und Komma
     Private Sub TXT_Masse_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TXT_Masse.KeyPress
-        ' Allows digits, backspace (8), space (32), point and comma. Pasted text bypasses this
-        ' check.
-        If (Not (Asc(e.KeyChar) >= 48 AndAlso Asc(e.KeyChar) <= 57 OrElse Asc(e.KeyChar) = 8 _
-            OrElse Asc(e.KeyChar) = 32 OrElse Asc(e.KeyChar) = Asc(".") OrElse Asc(e.KeyChar) = Asc(","))) Then e.Handled = True
+        ' Allows digits, backspace, space, point and comma. Pasted text bypasses this check.
+        If (Not (Asc(e.KeyChar) >= Asc("0") AndAlso Asc(e.KeyChar) <= Asc("9") OrElse Asc(e.KeyChar) = Keys.Back _
+            OrElse Asc(e.KeyChar) = Keys.Space OrElse Asc(e.KeyChar) = Asc(".") OrElse Asc(e.KeyChar) = Asc(","))) Then e.Handled = True
     End Sub
 
 #Region "Berechnungen"

@@ -160,14 +160,14 @@ Partial Public Class FRM_Hauptmenü
 #Region "Zahlen checken"
 
     ''' <summary>
-    ''' Typed characters other than digits, backspace (8), comma, minus and point are swallowed.
+    ''' Typed characters other than digits, backspace, comma, minus and point are swallowed.
     ''' AndAlso binds tighter than OrElse, so the digit range is tested as one condition.
     ''' </summary>
     Private Sub TXT_Zahlen_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TXT_Dichte.KeyPress, TXT_Grad.KeyPress, TXT_Rm.KeyPress, TXT_Re.KeyPress, TXT_A.KeyPress, TXT_E.KeyPress
 
         Dim asciiValue As Integer = Asc(e.KeyChar)
         If Not (asciiValue >= Asc("0") AndAlso asciiValue <= Asc("9") OrElse
-        asciiValue = 8 OrElse asciiValue = Asc(",") OrElse asciiValue = Asc("-") OrElse
+        asciiValue = Keys.Back OrElse asciiValue = Asc(",") OrElse asciiValue = Asc("-") OrElse
         asciiValue = Asc(".")) Then
             e.Handled = True
         End If
