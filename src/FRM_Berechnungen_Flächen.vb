@@ -76,14 +76,14 @@ Public Class FRM_Berechnungen_Flächen
     ''' get through; any other key is swallowed by setting Handled.
     ''' </summary>
     Private Sub TB_SeiteA_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TB_SeiteB.KeyPress, TB_SeiteA.KeyPress
-        Dim verwerfen As Boolean
+        Dim zulassen As Boolean
         Select Case Asc(e.KeyChar)
             Case Keys.Back, Keys.Space, Asc("0") To Asc("9")
-                verwerfen = True
+                zulassen = True
             Case Else
-                verwerfen = Asc(e.KeyChar) = Asc(".")
+                zulassen = Asc(e.KeyChar) = Asc(".")
         End Select
-        If Not verwerfen Then
+        If Not zulassen Then
             e.Handled = True
         End If
     End Sub

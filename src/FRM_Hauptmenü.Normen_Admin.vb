@@ -461,12 +461,12 @@ Partial Public Class FRM_Hauptmenü
 
     Private Sub TXT_Passwort_Admin_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles TXT_Passwort_Admin.KeyDown
         If e.KeyCode = Keys.Enter Then
-            PW2()
+            PW_Admin()
         End If
     End Sub
 
 
-    Private Sub PW2()
+    Private Sub PW_Admin()
 
         Dim Passwort As String = ConfigurationManager.AppSettings("Adminpasswort")
 
